@@ -8,10 +8,10 @@ Public Class AdministracionBD
         If Not GLOBALES.RUTA_MODIFICADA Then
             Dim RutaSinNombreBase As String = GLOBALES.RUTA_BASE
             Dim pos As Integer
-            pos = InStrRev(RutaSinNombreBase, "\")
+            pos = InStrRev(RutaSinNombreBase, IO.Path.DirectorySeparatorChar)
             RutaSinNombreBase = RutaSinNombreBase.Remove(pos - 1)
 
-            pos = InStrRev(RutaSinNombreBase, "\")
+            pos = InStrRev(RutaSinNombreBase, IO.Path.DirectorySeparatorChar)
             RutaSinNombreBase = RutaSinNombreBase.Remove(pos - 1)
 
             GLOBALES.RUTA_BASE = RutaSinNombreBase & "\" & "Base Coso"
