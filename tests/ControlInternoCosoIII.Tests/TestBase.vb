@@ -10,6 +10,8 @@ Public MustInherit Class TestBase
     Protected ReadOnly Mensajes As New List(Of String)
     ''' <summary>The button each message box is answered with.</summary>
     Protected Respuesta As DialogResult = DialogResult.OK
+    ''' <summary>The file each open or save dialog is answered with; Nothing cancels it.</summary>
+    Protected ArchivoElegido As String
     Private WithEvents cierraMensajes As New Timer With {.Interval = 50, .Enabled = True}
 
     Sub New()
@@ -25,15 +27,25 @@ Public MustInherit Class TestBase
                 Dim texto = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Mensajes.Add(If(texto Is Nothing, f.Text, CStr(texto.GetValue(f))))
                 f.DialogResult = Respuesta
+            ElseIf f.GetType().Name = "DialogForm" Then
+                ' Mono's file dialogs: the file is typed into the dialog's name box and accepted.
+                Dim campos = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                Dim dialogo = f.GetType().GetField("owner", campos).GetValue(f)
+                If ArchivoElegido Is Nothing Then
+                    f.DialogResult = DialogResult.Cancel
+                Else
+                    GetType(FileDialog).GetField("fileNameComboBox", campos).GetValue(dialogo).Text = ArchivoElegido
+                    GetType(FileDialog).GetField("openSaveButton", campos).GetValue(dialogo).PerformClick()
+                End If
             End If
         Next
     End Sub
 
-    ''' <summary>Runs a query on the test's database and gives back its first table.</summary>
+    ''' <summary>Runs a query on the test's database and gives back its first table, if any.</summary>
     Protected Function Consulta(sql As String) As DataTable
         Dim datos As New AccesoDatos
         datos.conectar()
-        Return datos.QueryAccess(sql).Tables(0)
+        Return datos.QueryAccess(sql).Tables.Cast(Of DataTable)().FirstOrDefault()
     End Function
 
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
