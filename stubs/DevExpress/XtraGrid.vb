@@ -54,7 +54,14 @@ Namespace DevExpress.XtraGrid
 
     Public Class GridSplitContainer
         Inherits Panel
+        Implements ISupportInitialize
         Public Property Grid As GridControl
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
 End Namespace

@@ -69,14 +69,18 @@ Namespace DevExpress.XtraLayout
                 Dim fnt = If(i.AppearanceItemCaption.Font, Font)
                 Dim fg = If(i.AppearanceItemCaption.ForeColor.IsEmpty, ForeColor, i.AppearanceItemCaption.ForeColor)
                 Dim sz = TextRenderer.MeasureText(i.Text, fnt)
+                Dim w = If(i.TextSize.Width > 0, i.TextSize.Width, sz.Width)
                 Dim flags = TextFormatFlags.WordBreak Or TextFormatFlags.EndEllipsis
                 Dim box As Rectangle
                 If i.TextLocation = DevExpress.Utils.Locations.Top Then
                     box = New Rectangle(c.Left, c.Top - i.TextToControlDistance - sz.Height, c.Width, sz.Height)
                 Else
-                    Dim w = If(i.TextSize.Width > 0, i.TextSize.Width, sz.Width)
                     box = New Rectangle(c.Left - i.TextToControlDistance - w, c.Top, w, Math.Max(c.Height, sz.Height))
-                    If c.Height < 2 * sz.Height Then flags = flags Or TextFormatFlags.VerticalCenter
+                    If c.Height < 2 * sz.Height Then
+                        flags = TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis
+                        ' A one-line caption wider than the room the designer measured is drawn a little smaller.
+                        If sz.Width > w Then fnt = New Font(fnt.FontFamily, fnt.Size * Math.Max(0.75F, CSng(w / sz.Width)), fnt.Style)
+                    End If
                 End If
                 TextRenderer.DrawText(e.Graphics, i.Text, fnt, box, fg, flags)
             Next
