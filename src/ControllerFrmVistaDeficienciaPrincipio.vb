@@ -62,10 +62,7 @@ Public Class ControllerFrmVistaDeficienciaPrincipio
         deficiencia.seleccionaDeficiencia(idSeleccionado)
         deficiencia.comentarioControlCompensacion = frm.txtComentario.Text
         deficiencia.descripcionRelacionOtroPrincipio = frm.txtDeficiencia.Text
-        ' Single quotes are doubled as SQL string literals require. The text on the form is left
-        ' unchanged.
-        deficiencia.comentarioControlCompensacion = Replace(deficiencia.comentarioControlCompensacion, "'", "''")
-        deficiencia.descripcionRelacionOtroPrincipio = Replace(deficiencia.descripcionRelacionOtroPrincipio, "'", "''")
+        ' ActualizarDeficiencia doubles the single quotes itself.
         deficiencia.ActualizarDeficiencia()
         MsgBox("Deficiencia Actualizada", MsgBoxStyle.Information)
 
