@@ -188,6 +188,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
     Public Class OptionsView
         Public Property ShowGroupPanel As Boolean = True
+        ''' <summary>True stretches the columns over the grid's width; False keeps each column's width.</summary>
+        Public Property ColumnAutoWidth As Boolean = True
+        ''' <summary>True wraps each cell's text and makes each row as high as it needs.</summary>
+        Public Property RowAutoHeight As Boolean
     End Class
 
     Public Class GridView
@@ -241,6 +245,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 If c.Width > 0 Then col.Width = c.Width
                 grid.Table.Columns.Add(col)
             Next
+            grid.Table.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
+            grid.Table.DefaultCellStyle.WrapMode = If(OptionsView.RowAutoHeight, DataGridViewTriState.True, DataGridViewTriState.NotSet)
+            grid.Table.AutoSizeRowsMode = If(OptionsView.RowAutoHeight, DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
             grid.Table.DataSource = rows
         End Sub
 
@@ -297,7 +304,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
 
         Public Sub BestFitColumns()
-            If grid IsNot Nothing AndAlso grid.Table.ColumnCount > 0 Then grid.Table.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
+            If grid Is Nothing OrElse grid.Table.ColumnCount = 0 Then Return
+            grid.Table.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
+            ' The fitted widths stay with the columns, so a later rebuild of the shown columns keeps them.
+            Dim anchos = grid.Table.Columns.Cast(Of DataGridViewColumn)().ToDictionary(Function(c) c.Name, Function(c) c.Width)
+            For Each c In Columns.Where(Function(x) anchos.ContainsKey(x.FieldName))
+                c.Width = anchos(c.FieldName)
+            Next
         End Sub
     End Class
 
