@@ -66,18 +66,18 @@ Partial Class frmAdminDeficiencias
         '
         'Controles
         '
-        Me.cbbComponente.Location = New System.Drawing.Point(92, 12)
+        Me.cbbComponente.Location = New System.Drawing.Point(107, 12)
         Me.cbbComponente.Name = "cbbComponente"
-        Me.cbbComponente.Size = New System.Drawing.Size(246, 20)
+        Me.cbbComponente.Size = New System.Drawing.Size(231, 20)
         Me.cbbPrincipio.Location = New System.Drawing.Point(407, 12)
         Me.cbbPrincipio.Name = "cbbPrincipio"
         Me.cbbPrincipio.Size = New System.Drawing.Size(261, 20)
         Me.cbbInteres.Location = New System.Drawing.Point(772, 12)
         Me.cbbInteres.Name = "cbbInteres"
         Me.cbbInteres.Size = New System.Drawing.Size(196, 20)
-        Me.cbbGrave.Location = New System.Drawing.Point(92, 36)
+        Me.cbbGrave.Location = New System.Drawing.Point(107, 36)
         Me.cbbGrave.Name = "cbbGrave"
-        Me.cbbGrave.Size = New System.Drawing.Size(116, 22)
+        Me.cbbGrave.Size = New System.Drawing.Size(101, 22)
         Me.btnLimpiar.Location = New System.Drawing.Point(212, 36)
         Me.btnLimpiar.Name = "btnLimpiar"
         Me.btnLimpiar.Size = New System.Drawing.Size(136, 22)
@@ -124,7 +124,7 @@ Partial Class frmAdminDeficiencias
         Me.LayoutControlItem1.Location = New System.Drawing.Point(0, 0)
         Me.LayoutControlItem1.Size = New System.Drawing.Size(330, 24)
         Me.LayoutControlItem1.Text = "Componente:"
-        Me.LayoutControlItem1.TextSize = New System.Drawing.Size(75, 13)
+        Me.LayoutControlItem1.TextSize = New System.Drawing.Size(90, 13)
         Me.LayoutControlItem2.Control = Me.cbbPrincipio
         Me.LayoutControlItem2.Location = New System.Drawing.Point(330, 0)
         Me.LayoutControlItem2.Size = New System.Drawing.Size(330, 24)
@@ -139,7 +139,7 @@ Partial Class frmAdminDeficiencias
         Me.LayoutControlItem4.Location = New System.Drawing.Point(0, 24)
         Me.LayoutControlItem4.Size = New System.Drawing.Size(200, 26)
         Me.LayoutControlItem4.Text = "Es grave:"
-        Me.LayoutControlItem4.TextSize = New System.Drawing.Size(75, 13)
+        Me.LayoutControlItem4.TextSize = New System.Drawing.Size(90, 13)
         Me.LayoutControlItem5.Control = Me.btnLimpiar
         Me.LayoutControlItem5.Location = New System.Drawing.Point(200, 24)
         Me.LayoutControlItem5.Size = New System.Drawing.Size(140, 26)
