@@ -37,6 +37,7 @@ Partial Class frmReportes
         Me.barDockControlRight = New DevExpress.XtraBars.BarDockControl()
         Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LayoutControl1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.LayoutControl1.SuspendLayout()
         Me.SuspendLayout()
@@ -51,24 +52,24 @@ Partial Class frmReportes
         Me.LayoutControl1.Location = New System.Drawing.Point(0, 0)
         Me.LayoutControl1.Name = "LayoutControl1"
         Me.LayoutControl1.Root = Me.LayoutControlGroup1
-        Me.LayoutControl1.Size = New System.Drawing.Size(620, 178)
+        Me.LayoutControl1.Size = New System.Drawing.Size(1000, 178)
         '
         'Controles
         '
         Me.tileReporteCompleto.Location = New System.Drawing.Point(12, 12)
         Me.tileReporteCompleto.Name = "tileReporteCompleto"
         Me.tileReporteCompleto.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.tileReporteCompleto.Size = New System.Drawing.Size(296, 86)
+        Me.tileReporteCompleto.Size = New System.Drawing.Size(486, 86)
         Me.tileReporteCompleto.Text = "Reporte completo (Excel)"
-        Me.tileReporteZALVINOR.Location = New System.Drawing.Point(312, 12)
+        Me.tileReporteZALVINOR.Location = New System.Drawing.Point(502, 12)
         Me.tileReporteZALVINOR.Name = "tileReporteZALVINOR"
         Me.tileReporteZALVINOR.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.tileReporteZALVINOR.Size = New System.Drawing.Size(296, 86)
+        Me.tileReporteZALVINOR.Size = New System.Drawing.Size(486, 86)
         Me.tileReporteZALVINOR.Text = "Reporte para el ZALVINOR"
         Me.ProgressBar1.Location = New System.Drawing.Point(137, 102)
         Me.ProgressBar1.Name = "ProgressBar1"
-        Me.ProgressBar1.Size = New System.Drawing.Size(471, 22)
-        Me.btnSalir.Location = New System.Drawing.Point(512, 128)
+        Me.ProgressBar1.Size = New System.Drawing.Size(851, 22)
+        Me.btnSalir.Location = New System.Drawing.Point(892, 128)
         Me.btnSalir.Name = "btnSalir"
         Me.btnSalir.Size = New System.Drawing.Size(96, 38)
         Me.btnSalir.Text = "Salir"
@@ -80,32 +81,32 @@ Partial Class frmReportes
         Me.LayoutControlGroup1.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlItem1, Me.LayoutControlItem2, Me.LayoutControlItem3, Me.EmptySpaceItem1, Me.LayoutControlItem4})
         Me.LayoutControlGroup1.Location = New System.Drawing.Point(0, 0)
         Me.LayoutControlGroup1.Name = "Root"
-        Me.LayoutControlGroup1.Size = New System.Drawing.Size(620, 178)
+        Me.LayoutControlGroup1.Size = New System.Drawing.Size(1000, 178)
         Me.LayoutControlGroup1.TextVisible = False
         '
         'Elementos del diseño
         '
         Me.LayoutControlItem1.Control = Me.tileReporteCompleto
         Me.LayoutControlItem1.Location = New System.Drawing.Point(0, 0)
-        Me.LayoutControlItem1.Size = New System.Drawing.Size(300, 90)
+        Me.LayoutControlItem1.Size = New System.Drawing.Size(490, 90)
         Me.LayoutControlItem1.TextSize = New System.Drawing.Size(0, 0)
         Me.LayoutControlItem1.TextVisible = False
         Me.LayoutControlItem2.Control = Me.tileReporteZALVINOR
-        Me.LayoutControlItem2.Location = New System.Drawing.Point(300, 0)
-        Me.LayoutControlItem2.Size = New System.Drawing.Size(300, 90)
+        Me.LayoutControlItem2.Location = New System.Drawing.Point(490, 0)
+        Me.LayoutControlItem2.Size = New System.Drawing.Size(490, 90)
         Me.LayoutControlItem2.TextSize = New System.Drawing.Size(0, 0)
         Me.LayoutControlItem2.TextVisible = False
         Me.LayoutControlItem3.Control = Me.ProgressBar1
         Me.LayoutControlItem3.Location = New System.Drawing.Point(0, 90)
-        Me.LayoutControlItem3.Size = New System.Drawing.Size(600, 26)
+        Me.LayoutControlItem3.Size = New System.Drawing.Size(980, 26)
         Me.LayoutControlItem3.Text = "Progreso del reporte:"
         Me.LayoutControlItem3.TextSize = New System.Drawing.Size(120, 13)
         Me.EmptySpaceItem1.AllowHotTrack = False
         Me.EmptySpaceItem1.Location = New System.Drawing.Point(0, 116)
-        Me.EmptySpaceItem1.Size = New System.Drawing.Size(500, 42)
+        Me.EmptySpaceItem1.Size = New System.Drawing.Size(880, 42)
         Me.EmptySpaceItem1.TextSize = New System.Drawing.Size(0, 0)
         Me.LayoutControlItem4.Control = Me.btnSalir
-        Me.LayoutControlItem4.Location = New System.Drawing.Point(500, 116)
+        Me.LayoutControlItem4.Location = New System.Drawing.Point(880, 116)
         Me.LayoutControlItem4.Size = New System.Drawing.Size(100, 42)
         Me.LayoutControlItem4.TextSize = New System.Drawing.Size(0, 0)
         Me.LayoutControlItem4.TextVisible = False
@@ -134,6 +135,7 @@ Partial Class frmReportes
         '
         'barMensaje
         '
+        Me.barMensaje.Caption = "Mensaje"
         Me.barMensaje.Id = 0
         Me.barMensaje.Name = "barMensaje"
         '
@@ -141,21 +143,25 @@ Partial Class frmReportes
         '
         Me.barDockControlTop.CausesValidation = False
         Me.barDockControlTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.barDockControlTop.Size = New System.Drawing.Size(0, 0)
         '
         'barDockControlBottom
         '
         Me.barDockControlBottom.CausesValidation = False
         Me.barDockControlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.barDockControlBottom.Size = New System.Drawing.Size(0, 0)
         '
         'barDockControlLeft
         '
         Me.barDockControlLeft.CausesValidation = False
         Me.barDockControlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.barDockControlLeft.Size = New System.Drawing.Size(0, 0)
         '
         'barDockControlRight
         '
         Me.barDockControlRight.CausesValidation = False
         Me.barDockControlRight.Dock = System.Windows.Forms.DockStyle.Right
+        Me.barDockControlRight.Size = New System.Drawing.Size(0, 0)
         '
         'BackgroundWorker1
         '
@@ -170,7 +176,7 @@ Partial Class frmReportes
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(620, 202)
+        Me.ClientSize = New System.Drawing.Size(1000, 202)
         Me.Controls.Add(Me.LayoutControl1)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
@@ -180,6 +186,7 @@ Partial Class frmReportes
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Reportes"
         CType(Me.LayoutControl1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.LayoutControl1.ResumeLayout(False)
         Me.ResumeLayout(False)
 
