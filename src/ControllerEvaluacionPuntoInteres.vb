@@ -32,12 +32,12 @@ Public Class ControllerEvaluacionPuntoInteres
 
             ' An empty stored value leaves the combo with no selection, so a point never evaluated
             ' shows no choice.
-            If evaluacionPuntoActual.funcionamiento <> "" Then
-                frm.cmbFuncionamiento.SelectedItem = evaluacionPuntoActual.funcionamiento
-            End If
-
             If evaluacionPuntoActual.presente <> "" Then
                 frm.cmbPresente.SelectedItem() = evaluacionPuntoActual.presente
+            End If
+            ' Presence first: functioning chosen while presence is empty is cleared again.
+            If evaluacionPuntoActual.funcionamiento <> "" Then
+                frm.cmbFuncionamiento.SelectedItem = evaluacionPuntoActual.funcionamiento
             End If
 
             frm.txtresumen.Text = evaluacionPuntoActual.resumenControles

@@ -367,6 +367,16 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ''' <summary>Setting it sets EditValue: an item chooses it, anything else (such as "") clears the choice.</summary>
+        Public Shadows Property SelectedItem As Object
+            Get
+                Return MyBase.SelectedItem
+            End Get
+            Set(value As Object)
+                EditValue = value
+            End Set
+        End Property
+
         ''' <summary>Setting it puts that text in the editor: an item's text chooses the item, "" clears.</summary>
         Public Shadows Property SelectedText As String
             Get

@@ -12,22 +12,28 @@ Public Class ScreensTests
     End Sub
 
     <Fact>
-    Public Sub ElNivelDeUnPuntoSaleDePresenteYFuncionamientoYSeGuarda()
+    Public Sub ElNivelDeUnPuntoSaleDePresenteYFuncionamientoYSeGuardaYSeCarga()
         Dim f As New frmEvaluacionPuntoInteres(1)
         f.Show()
-        f.cmbPresente.SelectedItem = "SI"
-        f.cmbFuncionamiento.SelectedItem = "MEDIO"
-        Assert.Equal("INTERMEDIO", f.lblNivelMadurez.Text)
         ' NO forces functioning to NO and locks it.
         f.cmbPresente.SelectedItem = "NO"
         Assert.Equal("NO", f.cmbFuncionamiento.SelectedItem)
         Assert.True(f.cmbFuncionamiento.Properties.ReadOnly)
         Assert.Equal("INEXISTENTE", f.lblNivelMadurez.Text)
-        f.txtresumen.Text = "Sin controles"
+        f.cmbPresente.SelectedItem = "SI"
+        f.cmbFuncionamiento.SelectedItem = "MEDIO"
+        Assert.Equal("INTERMEDIO", f.lblNivelMadurez.Text)
+        f.txtresumen.Text = "Controles de l'área"
         f.txtReferencia.Text = "Ley 10.336"
         f.btnGuardar.PerformClick()
-        Assert.Equal("INEXISTENTE", Consulta("SELECT NivelMadurez FROM EvaluacionPuntoInteres WHERE idPuntoInteres = 1").Rows(0)(0))
         Assert.True(f.IsDisposed)
+        Assert.Equal("INTERMEDIO", Consulta("SELECT NivelMadurez FROM EvaluacionPuntoInteres WHERE idPuntoInteres = 1").Rows(0)(0))
+        ' Opened again, the point shows both answers it was saved with.
+        Dim otra As New frmEvaluacionPuntoInteres(1)
+        otra.Show()
+        Assert.Equal("SI", otra.cmbPresente.SelectedItem)
+        Assert.Equal("MEDIO", otra.cmbFuncionamiento.SelectedItem)
+        Assert.Equal("Controles de l'área", otra.txtresumen.Text)
     End Sub
 
     <Fact>
