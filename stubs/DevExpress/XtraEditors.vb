@@ -224,6 +224,7 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
+    ''' <summary>A Label that widens to show its whole text on one line.</summary>
     Public Class LabelControl
         Inherits Label
         Public ReadOnly Property Appearance As AppearanceObject
@@ -231,6 +232,11 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             Appearance = New AppearanceObject(Me)
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            If PreferredWidth > Width Then Width = PreferredWidth
         End Sub
     End Class
 
@@ -306,7 +312,8 @@ Namespace DevExpress.XtraEditors
         Private ReadOnly popup As New ToolStripDropDown()
 
         Public Sub New()
-            Dim pick As New Button() With {.Text = "▼", .Dock = DockStyle.Right, .Width = 18, .Cursor = Cursors.Default}
+            Dim pick As New Button() With {.Dock = DockStyle.Right, .Width = 16, .Cursor = Cursors.Default}
+            AddHandler pick.Paint, Sub(s, e) ControlPaint.DrawComboButton(e.Graphics, pick.ClientRectangle, ButtonState.Normal)
             Controls.Add(pick)
             popup.Items.Add(New ToolStripControlHost(calendar))
             AddHandler pick.Click, Sub() If Not Properties.ReadOnly Then popup.Show(Me, 0, Height)
