@@ -138,4 +138,97 @@ Public Class JobsTests
         Assert.Equal("Versión 1.0.0.0", acerca.lblVersion.Text)
     End Sub
 
+    Private Sub EvaluaComponentes(ParamArray niveles As String())
+        For i = 0 To niveles.Length - 1
+            Dim c As New EvaluacionComponentes With {.idComponente = i + 1, .madurezComponente = niveles(i), .presente = "SI",
+                .funcionamiento = "SI", .explicacionConclusion = "Conclusión " & (i + 1), .presenteExplicacion = "", .funcionamientoExplicacion = ""}
+            c.insertaEvaluarComponente()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub LaEvaluacionGeneralSeGuardaYSeCargaDeNuevo()
+        Dim general As New frmEvaluacionGeneral
+        general.Show()
+        Assert.Equal("NO", general.cbOperaciones.SelectedItem)
+        Dim servicio = ""
+        AlAbrir(Of frmSeleccionInstitucion)(Sub(f)
+                                                f.cbMinisterio.SelectedIndex = 0
+                                                f.cbServicio.SelectedIndex = 0
+                                                servicio = CStr(f.cbServicio.SelectedItem)
+                                                f.SimpleButton1.PerformClick()
+                                            End Sub)
+        general.btnBuscar.PerformClick()
+        general.cbOperaciones.SelectedItem = "SI"
+        general.txtFundamento.Text = "Fundamento de l'auditor"
+        general.btnGuardar.PerformClick()
+        Assert.Equal({"Evaluación guardada correctamente"}, Mensajes)
+        general.Close()
+
+        Dim otra As New frmEvaluacionGeneral
+        otra.Show()
+        Assert.NotEqual("", servicio)
+        Assert.Equal(servicio, otra.lblInstitucion.Text)
+        Assert.Equal("SI", otra.cbOperaciones.SelectedItem)
+        Assert.Equal("Fundamento de l'auditor", otra.txtFundamento.Text)
+        otra.btnGuardar.PerformClick()
+        Assert.Equal("Evaluación modificada correctamente", Mensajes.Last())
+        Assert.Equal(1, Consulta("SELECT * FROM EvaluacionGeneral").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub UnComponenteInexistenteLimitaLaMadurezGeneral()
+        EvaluaComponentes("AVANZADO", "AVANZADO", "AVANZADO", "AVANZADO", "INEXISTENTE")
+        Dim general As New frmEvaluacionGeneral
+        general.Show()
+        Assert.Equal("INEXISTENTE", general.txtMadurez5.Text)
+        general.cbFunciona.SelectedItem = "SI"
+        general.cbEfectivo.SelectedItem = "SI"
+        general.cbFuncionamiento.SelectedItem = "Alto"
+        Assert.Equal("AVANZADO", general.txtMadurez.Text)
+        Assert.Contains("no debe ser mayor a INEXISTENTE", general.lblMensajeCriterioUsuario1.Text)
+        general.cbFunciona.SelectedItem = "NO"
+        Assert.Equal("INEXISTENTE", general.txtMadurez.Text)
+        Assert.Equal("", general.lblMensajeCriterioUsuario1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ElReporteParaZalvinorPideTresComponentesYSeCifra()
+        Dim reportes As New frmReportes
+        reportes.Show()
+        Assert.False(reportes.tileReporteZALVINOR.Enabled)
+        Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, reportes.barMensaje.Visibility)
+        reportes.Close()
+
+        EvaluaComponentes("INICIAL", "INTERMEDIO", "AVANZADO")
+        reportes = New frmReportes
+        reportes.Show()
+        Assert.True(reportes.tileReporteZALVINOR.Enabled)
+        Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Never, reportes.barMensaje.Visibility)
+        ArchivoElegido = Path.Combine(Carpeta, "para-zalvinor")
+        reportes.tileReporteZALVINOR.PerformClick()
+        Assert.True(File.Exists(ArchivoElegido & ".cryptsl"))
+    End Sub
+
+    <Fact>
+    Public Sub ElReporteCompletoSeGuardaDondeDiceElUsuario()
+        Dim reportes As New frmReportes
+        reportes.Show()
+        reportes.tileReporteCompleto.PerformClick()
+        Assert.Equal({"Debe ingresar la Institución desde la pantalla de 'Evaluación General'"}, Mensajes)
+
+        Dim evaluacion As New EvaluacionGeneral With {.operaciones = "SI", .informacion = "SI", .cumplimiento = "SI", .madurez = "",
+            .funcionamiento = "", .efectivo = "", .conclusion = "", .ministerio = "Ministerio", .servicio = "Servicio evaluado", .subServicio = ""}
+        evaluacion.insertarEvaluacion()
+        ArchivoElegido = Path.Combine(Carpeta, "reporte.xlsx")
+        reportes.tileReporteCompleto.PerformClick()
+        Dim limite = Now.AddSeconds(60)
+        While reportes.BackgroundWorker1.IsBusy AndAlso Now < limite
+            Application.DoEvents()
+        End While
+        Assert.True(File.Exists(ArchivoElegido))
+        Assert.Equal(100, reportes.ProgressBar1.Value)
+        Assert.Contains("El reporte fue generado correctamente", Mensajes)
+    End Sub
+
 End Class
