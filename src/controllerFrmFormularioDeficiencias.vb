@@ -38,10 +38,6 @@ Public Class controllerFrmFormularioDeficiencias
             deficiencia.planFecha = .DateEdit1.Text
             deficiencia.planResponsable = .txtresponsable.Text
 
-            deficiencia.descripcion = Replace(.txtdescripcion.Text, "'", "''")
-            deficiencia.consideracionGravedad = Replace(.txtconsideracion.Text, "'", "''")
-            deficiencia.planMedidas = Replace(.txtmedidas.Text, "'", "''")
-            deficiencia.planResponsable = Replace(.txtresponsable.Text, "'", "''")
             deficiencia.esGrave = .cbGrave.SelectedItem
         End With
 

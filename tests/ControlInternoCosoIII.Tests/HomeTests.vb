@@ -1,0 +1,83 @@
+Public Class HomeTests
+    Inherits TestBase
+
+    Private Sub EvaluaComponente(idComponente As Integer, madurez As String)
+        Dim evaluacion As New EvaluacionComponentes With {.idComponente = idComponente, .madurezComponente = madurez,
+            .presente = "SI", .funcionamiento = "Alto", .nivelMadurez = 4, .explicacionConclusion = "Conclusión"}
+        evaluacion.insertaEvaluarComponente()
+    End Sub
+
+    <Fact>
+    Public Sub LaPantallaPrincipalMuestraElAvanceDeCadaComponente()
+        For Each idPrincipio In {16, 17}
+            Dim evaluacion As New EvaluacionPrincipios(idPrincipio) With {.idcomponente = 5, .nivelMadurezPrincipio = "AVANZADO"}
+            evaluacion.InsertarEvaluacionPrincipio()
+        Next
+        EvaluaComponente(5, "AVANZADO")
+        Dim home As New frmHome
+        home.Show()
+        Application.DoEvents()
+        home.controller.activarBotonesComponentes()
+        home.controller.porcentajeEvaluacionPrincipios()
+        home.controller.porcentajeEvaluacionComponentes()
+        home.controller.mostrarEvaluacionCompletada()
+        Assert.Equal(GLOBALES.NOMBRE_PROGRAMA, home.Text)
+        Assert.Equal("", home.TextEdit1.Text)
+        Assert.True(home.btncompo5.Enabled)
+        Assert.False(home.btncompo1.Enabled)
+        Assert.EndsWith("100%", home.btnprinci5.Text)
+        Assert.EndsWith("0%", home.btnprinci1.Text)
+        Assert.EndsWith("100%", home.btncompo5.Text)
+        Assert.Equal(DevExpress.XtraLayout.Utils.LayoutVisibility.Always, home.LayoutControlItem20.Visibility)
+        Assert.NotNull(home.PictureEdit5.Image)
+    End Sub
+
+    <Fact>
+    Public Sub UnaBaseAntiguaSeActualizaConservandoSusFilas()
+        Consulta("UPDATE CosoApp SET versionBase = 0")
+        Dim evaluacion As New EvaluacionPrincipios(1) With {.idcomponente = 1, .nivelMadurezPrincipio = "INICIAL"}
+        evaluacion.InsertarEvaluacionPrincipio()
+        Try
+            Dim controlador As New controllerFrmHome
+            Assert.Equal(1, New AccesoDatos().obtieneVersionBase())
+            Assert.Equal("INICIAL", New EvaluacionPrincipios(1).nivelMadurezPrincipio)
+            Assert.Contains("Se han Actualizados los Registros", Mensajes)
+        Finally
+            AdministracionBD.reemplazaArchivoTMPBase()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LaBaseExportadaSeImportaDeNuevo()
+        Dim evaluacion As New EvaluacionPrincipios(3) With {.idcomponente = 1, .nivelMadurezPrincipio = "INTERMEDIO"}
+        evaluacion.InsertarEvaluacionPrincipio()
+        Dim controlador As New controllerFrmHome
+        ArchivoElegido = Path.Combine(Carpeta, "respaldo")
+        controlador.exportarBase()
+        Assert.True(File.Exists(ArchivoElegido & ".coso"))
+        Consulta("DELETE FROM PrincipioEvaluado")
+        ArchivoElegido &= ".coso"
+        Respuesta = DialogResult.No
+        controlador.importarBase()
+        Assert.Equal("INTERMEDIO", New EvaluacionPrincipios(3).nivelMadurezPrincipio)
+        Assert.Contains("El archivo fué Importado correctamente.", Mensajes)
+    End Sub
+
+    <Fact>
+    Public Sub BorrarLaBaseDejaSoloElMarcoCoso()
+        Dim evaluacion As New EvaluacionPrincipios(5) With {.idcomponente = 1, .nivelMadurezPrincipio = "INICIAL"}
+        evaluacion.InsertarEvaluacionPrincipio()
+        Dim punto As New PuntoInteres With {.nombre = "Propio", .descripcion = "Del usuario", .estado = 1, .idPrincipio = 5}
+        punto.AgregarPuntoInteres()
+        Dim home As New frmHome
+        home.controller.frm = home
+        Respuesta = DialogResult.No
+        home.controller.borrarBase()
+        Assert.Equal(1, EvaluacionGeneral.obtieneTotalPrincipios())
+        Respuesta = DialogResult.Yes
+        home.controller.borrarBase()
+        Assert.Equal(0, EvaluacionGeneral.obtieneTotalPrincipios())
+        Assert.Equal(84, EvaluacionGeneral.obtieneTotalInteres())
+    End Sub
+
+End Class
