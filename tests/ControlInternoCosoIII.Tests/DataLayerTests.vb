@@ -1,16 +1,6 @@
 Public Class DataLayerTests
     Inherits TestBase
 
-    Private Sub EvaluaPrincipio(idComponente As Integer, idPrincipio As Integer, nivel As String)
-        Dim evaluacion As New EvaluacionPrincipios(idPrincipio)
-        evaluacion.idcomponente = idComponente
-        evaluacion.Presente = "SI"
-        evaluacion.funcionamiento = "SI"
-        evaluacion.Explicacion = "Explicación de l'auditor"
-        evaluacion.nivelMadurezPrincipio = nivel
-        evaluacion.InsertarEvaluacionPrincipio()
-    End Sub
-
     <Fact>
     Public Sub LaBaseSeCopiaDosCarpetasSobreLosDatosDelUsuario()
         Dim usuario = Path.Combine(Carpeta, "Empresa", "Producto", "1.0")

@@ -9,10 +9,8 @@ Public Class HomeTests
 
     <Fact>
     Public Sub LaPantallaPrincipalMuestraElAvanceDeCadaComponente()
-        For Each idPrincipio In {16, 17}
-            Dim evaluacion As New EvaluacionPrincipios(idPrincipio) With {.idcomponente = 5, .nivelMadurezPrincipio = "AVANZADO"}
-            evaluacion.InsertarEvaluacionPrincipio()
-        Next
+        EvaluaPrincipio(5, 16, "AVANZADO")
+        EvaluaPrincipio(5, 17, "AVANZADO")
         EvaluaComponente(5, "AVANZADO")
         Dim home As New frmHome
         home.Show()
@@ -35,8 +33,7 @@ Public Class HomeTests
     <Fact>
     Public Sub UnaBaseAntiguaSeActualizaConservandoSusFilas()
         Consulta("UPDATE CosoApp SET versionBase = 0")
-        Dim evaluacion As New EvaluacionPrincipios(1) With {.idcomponente = 1, .nivelMadurezPrincipio = "INICIAL"}
-        evaluacion.InsertarEvaluacionPrincipio()
+        EvaluaPrincipio(1, 1, "INICIAL")
         Try
             Dim controlador As New controllerFrmHome
             Assert.Equal(1, New AccesoDatos().obtieneVersionBase())
@@ -49,8 +46,7 @@ Public Class HomeTests
 
     <Fact>
     Public Sub LaBaseExportadaSeImportaDeNuevo()
-        Dim evaluacion As New EvaluacionPrincipios(3) With {.idcomponente = 1, .nivelMadurezPrincipio = "INTERMEDIO"}
-        evaluacion.InsertarEvaluacionPrincipio()
+        EvaluaPrincipio(1, 3, "INTERMEDIO")
         Dim controlador As New controllerFrmHome
         ArchivoElegido = Path.Combine(Carpeta, "respaldo")
         controlador.exportarBase()
@@ -65,8 +61,7 @@ Public Class HomeTests
 
     <Fact>
     Public Sub BorrarLaBaseDejaSoloElMarcoCoso()
-        Dim evaluacion As New EvaluacionPrincipios(5) With {.idcomponente = 1, .nivelMadurezPrincipio = "INICIAL"}
-        evaluacion.InsertarEvaluacionPrincipio()
+        EvaluaPrincipio(1, 5, "INICIAL")
         Dim punto As New PuntoInteres With {.nombre = "Propio", .descripcion = "Del usuario", .estado = 1, .idPrincipio = 5}
         punto.AgregarPuntoInteres()
         Dim home As New frmHome

@@ -5,32 +5,6 @@
 Public Class JobsTests
     Inherits TestBase
 
-    ''' <summary>Runs accion on the next shown form of type T (a dialog opened by the code), then closes it.</summary>
-    Private Sub AlAbrir(Of T As Form)(accion As Action(Of T))
-        Dim reloj As New Timer With {.Interval = 100, .Enabled = True}
-        AddHandler reloj.Tick, Sub()
-                                   Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                   If f Is Nothing Then Return
-                                   reloj.Dispose()
-                                   accion(f)
-                                   If Not f.IsDisposed Then f.Close()
-                               End Sub
-    End Sub
-
-    Private Function Deficiencia(idComponente As Integer, idPrincipio As Integer, idPunto As Integer, numero As String) As Integer
-        Dim d As New DeficienciaControl With {.idComponente = idComponente, .idPrincipio = idPrincipio, .idPuntoInteres = idPunto,
-            .descripcion = "Deficiencia " & numero, .correlativo = numero, .planFecha = "2026-12-31", .planMedidas = "Corregirla",
-            .planResponsable = "Jefe de control", .esGrave = "SI", .consideracionGravedad = "Afecta objetivos"}
-        d.AgregarDeficiencia()
-        Return CInt(Consulta("SELECT max(Id) FROM DeficienciasControl").Rows(0)(0))
-    End Function
-
-    Private Sub EvaluaPrincipio(idComponente As Integer, idPrincipio As Integer, nivel As String)
-        Dim evaluacion As New EvaluacionPrincipios(idPrincipio) With {.idcomponente = idComponente, .Presente = "SI",
-            .funcionamiento = "SI", .Explicacion = "Explicación del auditor", .nivelMadurezPrincipio = nivel}
-        evaluacion.InsertarEvaluacionPrincipio()
-    End Sub
-
     <Fact>
     Public Sub UnPuntoPendienteSeAgregaALaEvaluacionDelPrincipio()
         Dim admin As New frmAdminEvaluacionesPuntosInteres(2)
@@ -128,6 +102,83 @@ Public Class JobsTests
         registro.btnLimpiar.PerformClick()
         Assert.Equal(2, registro.GridView1.RowCount)
         Assert.Equal("", registro.cbbComponente.Text)
+    End Sub
+
+    <Fact>
+    Public Sub LaEvaluacionDeUnPrincipioPideSusCamposSeGuardaYSeModifica()
+        Dim f As New frmEvaluacionGeneralPrincipios(1)
+        f.Show()
+        f.lookPrincipio.EditValue = 2
+        f.cmbPresente.SelectedItem = "SI"
+        f.cmbFuncionamiento.SelectedItem = "MEDIO"
+        f.txtExplicacionPresente.Text = "Presente según l'acta"
+        f.txtExplicacionFuncion.Text = "Funciona en parte"
+        f.btnGuardar.PerformClick()
+        Assert.Equal("Por favor ingrese la explicación en el campo indicado", f.ErrorProvider1.GetError(f.txtExplicacion))
+        Assert.Equal(0, Consulta("SELECT * FROM PrincipioEvaluado").Rows.Count)
+        f.txtExplicacion.Text = "Conclusión del auditor"
+        f.btnGuardar.PerformClick()
+        f.Close()
+
+        Dim otra As New frmEvaluacionGeneralPrincipios(1)
+        otra.Show()
+        otra.lookPrincipio.EditValue = 2
+        Assert.Equal("MEDIO", otra.cmbFuncionamiento.SelectedItem)
+        Assert.Equal("INTERMEDIO", otra.txtMadurez.Text)
+        Assert.Equal("Presente según l'acta", otra.txtExplicacionPresente.Text)
+        otra.cmbFuncionamiento.SelectedItem = "ALTO"
+        otra.btnGuardar.PerformClick()
+        Assert.Equal(Enumerable.Repeat("Se ha registrado correctamente la evaluación del Principio", 2), Mensajes)
+        Dim filas = Consulta("SELECT idComponente, nivelMadurez FROM PrincipioEvaluado WHERE idPrincipio = 2").Rows
+        Assert.Equal(1, Consulta("SELECT * FROM PrincipioEvaluado").Rows.Count)
+        Assert.Equal(1L, filas(0)(0))
+        Assert.Equal("AVANZADO", filas(0)(1))
+    End Sub
+
+    <Fact>
+    Public Sub LaEvaluacionDeUnComponentePideSusCamposSeGuardaYSeModifica()
+        Dim f As New frmEvaluacionGeneralComponentes(2)
+        f.Show()
+        f.cbPresente.SelectedItem = "SI"
+        f.cbFuncion.SelectedItem = "Medio"
+        f.txtExplicacion.Text = "Conclusión de l'auditor"
+        f.txtExplicacionFuncionamiento.Text = "Funciona en parte"
+        f.btnGuardar.PerformClick()
+        Assert.Equal("COMPLETAR", f.ErrorProvider1.GetError(f.txtExplicacionPresente))
+        Assert.Equal({"Se han detectado datos faltantes, favor completar según lo indicado"}, Mensajes)
+        f.txtExplicacionPresente.Text = "Presente"
+        f.btnGuardar.PerformClick()
+        f.Close()
+
+        Dim otra As New frmEvaluacionGeneralComponentes(2)
+        otra.Show()
+        Assert.Equal("Medio", otra.cbFuncion.SelectedItem)
+        Assert.Equal("Conclusión de l'auditor", otra.txtExplicacion.Text)
+        otra.cbFuncion.SelectedItem = "Alto"
+        otra.btnGuardar.PerformClick()
+        Assert.Equal("Se ha registrado satisfactoriamente la evaluación del Componente", Mensajes.Last())
+        Dim filas = Consulta("SELECT NivelMadurez, Explicacion FROM ComponenteEvaluado WHERE idComponente = 2").Rows
+        Assert.Equal(1, Consulta("SELECT * FROM ComponenteEvaluado").Rows.Count)
+        Assert.Equal("AVANZADO", filas(0)(0))
+        Assert.Equal("Conclusión de l'auditor", filas(0)(1))
+    End Sub
+
+    <Fact>
+    Public Sub UnaDeficienciaAbiertaDesdeElRegistroGuardaSusCambios()
+        Dim id = Deficiencia(1, 1, 1, "1")
+        Dim registro As New frmAdminDeficiencias
+        registro.Show()
+        Dim cargada = ""
+        AlAbrir(Of frmFormularioDeficiencias)(Sub(f)
+                                                  cargada = f.txtdescripcion.Text & " " & CStr(f.cbGrave.SelectedItem)
+                                                  f.txtdescripcion.Text = "Sin firma de l'auditor"
+                                                  f.btnGuardar.PerformClick()
+                                              End Sub)
+        registro.btnVer.PerformClick()
+        Assert.Equal("Deficiencia 1 SI", cargada)
+        Assert.Equal({"Deficiencia actualizada correctamente"}, Mensajes)
+        Assert.Equal("Sin firma de l'auditor", registro.GridView1.GetRowCellDisplayText(0, "Descripción"))
+        Assert.Equal("Sin firma de l'auditor", Consulta("SELECT descripcion FROM DeficienciasControl WHERE Id = " & id).Rows(0)(0))
     End Sub
 
     <Fact>

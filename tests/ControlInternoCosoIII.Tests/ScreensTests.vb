@@ -66,9 +66,7 @@ Public Class ScreensTests
     <Fact>
     Public Sub UnPrincipioInexistenteLimitaElNivelDelComponente()
         For p = 1 To 5
-            Dim evaluacion As New EvaluacionPrincipios(p) With {.idcomponente = 1, .Presente = "SI", .funcionamiento = "SI",
-                .Explicacion = "Explicación", .nivelMadurezPrincipio = If(p = 1, "INEXISTENTE", "INTERMEDIO")}
-            evaluacion.InsertarEvaluacionPrincipio()
+            EvaluaPrincipio(1, p, If(p = 1, "INEXISTENTE", "INTERMEDIO"))
         Next
         Dim f As New frmEvaluacionGeneralComponentes(1)
         f.Show()
@@ -108,6 +106,25 @@ Public Class ScreensTests
         f.btnEliminar.PerformClick()
         Assert.Equal(filas - 1, f.GridView1.RowCount)
         Assert.Equal(0, Consulta("SELECT * FROM PuntoInteres WHERE nombreCorto = 'Punto propio'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub UnPuntoConDeficienciasNoSeQuitaDeLaEvaluacionDelPrincipio()
+        EvaluaPunto(6, "INICIAL")
+        EvaluaPunto(7, "INICIAL")
+        Deficiencia(1, 2, 6, "1")
+        Dim f As New frmAdminEvaluacionesPuntosInteres(2)
+        f.Show()
+        Dim tabla = DirectCast(f.grillaEvaluaciones.Controls(0), DataGridView)
+        For Each idPunto In {6, 7}
+            tabla.CurrentCell = tabla.Rows(Enumerable.Range(0, f.GridView1.RowCount).First(Function(i) CInt(f.GridView1.GetRowCellValue(i, "Id")) = idPunto)).Cells(0)
+            f.btnQuitarEvaluacion.PerformClick()
+        Next
+        Assert.StartsWith("El punto de interés tiene asociado al menos una Deficiencia de Control", Mensajes(0))
+        Assert.Equal("Se eliminó correctamente la evaluación del punto de interés seleccionado.", Mensajes(1))
+        Dim quedan = Consulta("SELECT idPuntoInteres FROM EvaluacionPuntoInteres").Rows
+        Assert.Equal(1, quedan.Count)
+        Assert.Equal(6L, quedan(0)(0))
     End Sub
 
 End Class

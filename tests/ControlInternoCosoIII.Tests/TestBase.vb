@@ -48,6 +48,32 @@ Public MustInherit Class TestBase
         Return datos.QueryAccess(sql).Tables.Cast(Of DataTable)().FirstOrDefault()
     End Function
 
+    ''' <summary>Runs accion on the next shown form of type T (a dialog opened by the code), then closes it.</summary>
+    Protected Sub AlAbrir(Of T As Form)(accion As Action(Of T))
+        Dim reloj As New Timer With {.Interval = 100, .Enabled = True}
+        AddHandler reloj.Tick, Sub()
+                                   Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                   If f Is Nothing Then Return
+                                   reloj.Dispose()
+                                   accion(f)
+                                   If Not f.IsDisposed Then f.Close()
+                               End Sub
+    End Sub
+
+    Protected Function Deficiencia(idComponente As Integer, idPrincipio As Integer, idPunto As Integer, numero As String) As Integer
+        Dim d As New DeficienciaControl With {.idComponente = idComponente, .idPrincipio = idPrincipio, .idPuntoInteres = idPunto,
+            .descripcion = "Deficiencia " & numero, .correlativo = numero, .planFecha = "2026-12-31", .planMedidas = "Corregirla",
+            .planResponsable = "Jefe de control", .esGrave = "SI", .consideracionGravedad = "Afecta objetivos"}
+        d.AgregarDeficiencia()
+        Return CInt(Consulta("SELECT max(Id) FROM DeficienciasControl").Rows(0)(0))
+    End Function
+
+    Protected Sub EvaluaPrincipio(idComponente As Integer, idPrincipio As Integer, nivel As String)
+        Dim evaluacion As New EvaluacionPrincipios(idPrincipio) With {.idcomponente = idComponente, .Presente = "SI",
+            .funcionamiento = "SI", .Explicacion = "Explicación de l'auditor", .nivelMadurezPrincipio = nivel}
+        evaluacion.InsertarEvaluacionPrincipio()
+    End Sub
+
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
         cierraMensajes.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
