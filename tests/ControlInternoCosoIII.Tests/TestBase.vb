@@ -19,6 +19,11 @@ Public MustInherit Class TestBase
         File.Copy(Path.Combine(My.Application.Info.DirectoryPath, "COSO3DB.db"), Path.Combine(Carpeta, "COSO3DB.db"))
         GLOBALES.RUTA_BASE = Carpeta
         GLOBALES.RUTA_MODIFICADA = True
+        ' Mono's file dialogs keep their last folder and recent files in these two files and rewrite them without
+        ' truncating, which leaves broken XML behind; each test starts without them.
+        Dim casa = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
+        File.Delete(Path.Combine(casa, ".mono", "mwf_config"))
+        File.Delete(Path.Combine(casa, ".recently-used"))
     End Sub
 
     Private Sub cierraMensajes_Tick(sender As Object, e As EventArgs) Handles cierraMensajes.Tick
@@ -72,6 +77,12 @@ Public MustInherit Class TestBase
         Dim evaluacion As New EvaluacionPrincipios(idPrincipio) With {.idcomponente = idComponente, .Presente = "SI",
             .funcionamiento = "SI", .Explicacion = "Explicación de l'auditor", .nivelMadurezPrincipio = nivel}
         evaluacion.InsertarEvaluacionPrincipio()
+    End Sub
+
+    Protected Sub EvaluaComponente(idComponente As Integer, madurez As String)
+        Dim evaluacion As New EvaluacionComponentes With {.idComponente = idComponente, .madurezComponente = madurez, .presente = "SI",
+            .funcionamiento = "SI", .explicacionConclusion = "Conclusión " & idComponente, .presenteExplicacion = "", .funcionamientoExplicacion = ""}
+        evaluacion.insertaEvaluarComponente()
     End Sub
 
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
