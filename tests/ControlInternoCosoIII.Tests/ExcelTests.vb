@@ -28,8 +28,7 @@ Public Class ExcelTests
         Call New EvaluacionGeneral With {.operaciones = "SI", .informacion = "NO", .cumplimiento = "SI", .madurez = "INTERMEDIO",
             .funcionamiento = "SI", .efectivo = "SI", .conclusion = "Fundamentos", .ministerio = "Ministerio de Salud",
             .servicio = "Servicio de Salud Valparaíso San Antonio", .subServicio = "Hospital Carlos Van Buren"}.insertarEvaluacion()
-        Call New EvaluacionComponentes With {.idComponente = 1, .madurezComponente = "INTERMEDIO", .presente = "SI", .funcionamiento = "SI",
-            .explicacionConclusion = "", .presenteExplicacion = "", .funcionamientoExplicacion = "", .nivelMadurez = 3}.insertaEvaluarComponente()
+        EvaluaComponente(1, "INTERMEDIO")
         Dim principio As New EvaluacionPrincipios(1) With {.idcomponente = 1, .Presente = "SI", .funcionamiento = "NO", .nivelMadurezPrincipio = "INICIAL",
             .Explicacion = "", .PresenteExplicacion = "", .FuncionamientoExplicacion = ""}
         principio.InsertarEvaluacionPrincipio()

@@ -1,12 +1,6 @@
 Public Class HomeTests
     Inherits TestBase
 
-    Private Sub EvaluaComponente(idComponente As Integer, madurez As String)
-        Dim evaluacion As New EvaluacionComponentes With {.idComponente = idComponente, .madurezComponente = madurez,
-            .presente = "SI", .funcionamiento = "Alto", .nivelMadurez = 4, .explicacionConclusion = "Conclusión"}
-        evaluacion.insertaEvaluarComponente()
-    End Sub
-
     <Fact>
     Public Sub LaPantallaPrincipalMuestraElAvanceDeCadaComponente()
         EvaluaPrincipio(5, 16, "AVANZADO")

@@ -191,9 +191,7 @@ Public Class JobsTests
 
     Private Sub EvaluaComponentes(ParamArray niveles As String())
         For i = 0 To niveles.Length - 1
-            Dim c As New EvaluacionComponentes With {.idComponente = i + 1, .madurezComponente = niveles(i), .presente = "SI",
-                .funcionamiento = "SI", .explicacionConclusion = "Conclusión " & (i + 1), .presenteExplicacion = "", .funcionamientoExplicacion = ""}
-            c.insertaEvaluarComponente()
+            EvaluaComponente(i + 1, niveles(i))
         Next
     End Sub
 
