@@ -19,7 +19,8 @@ Public Class frmHome
     ''' <summary>
     ''' Activated runs again each time a modal dialog closes and focus returns here, so the buttons
     ''' and percentages are refreshed after every evaluation. It reads idComponenteEditando, which
-    ''' stays 0 until a principle or component button is clicked.
+    ''' is 0 (all five components) until a principle or component button is clicked, and again
+    ''' after a wipe or an import.
     ''' </summary>
     Private Sub frmHome_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' controller.frm is assigned again here so the controller calls below always work on this
@@ -113,6 +114,7 @@ Public Class frmHome
 
     ' IMPORTAR BASE DE DATOS
     Private Sub barImportar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles barImportar.ItemClick
+        idComponenteEditando = 0
         controller.importarBase()
     End Sub
 
@@ -123,6 +125,7 @@ Public Class frmHome
 
     ' BORRAR BASE DE DATOS
     Private Sub barBorrar_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles barBorrar.ItemClick
+        idComponenteEditando = 0
         controller.frm = Me
         controller.borrarBase()
     End Sub

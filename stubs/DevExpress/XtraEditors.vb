@@ -219,8 +219,29 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property Appearance As AppearanceObject
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel()
 
+        ' Windows raises Activated again when a dialog or message box over the form closes; Mono
+        ' does not, so the form watches the active form while the program is idle and raises it.
+        Private estuvoActiva, otraFormaActiva As Boolean
+
         Public Sub New()
             Appearance = New AppearanceObject(Me)
+            AddHandler Application.Idle, AddressOf vigilaActivacion
+            AddHandler Disposed, Sub() RemoveHandler Application.Idle, AddressOf vigilaActivacion
+        End Sub
+
+        Private Sub vigilaActivacion(sender As Object, e As EventArgs)
+            Dim activa = ActiveForm
+            If activa Is Me Then
+                estuvoActiva = True
+                If otraFormaActiva Then OnActivated(EventArgs.Empty)
+            ElseIf activa IsNot Nothing AndAlso estuvoActiva Then
+                otraFormaActiva = True
+            End If
+        End Sub
+
+        Protected Overrides Sub OnActivated(e As EventArgs)
+            otraFormaActiva = False
+            MyBase.OnActivated(e)
         End Sub
     End Class
 

@@ -69,4 +69,59 @@ Public Class HomeTests
         Assert.Equal(84, EvaluacionGeneral.obtieneTotalInteres())
     End Sub
 
+    ''' <summary>Runs the message loop, as the program's own does, until hecho holds or five seconds pass.</summary>
+    Private Shared Sub Espera(hecho As Func(Of Boolean))
+        Dim limite = Date.Now.AddSeconds(5)
+        Do Until hecho() OrElse Date.Now > limite
+            Application.DoEvents()
+            Application.RaiseIdle(EventArgs.Empty)
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    <Fact>
+    Public Sub AlCerrarLaEvaluacionDeUnPrincipioLaPantallaPrincipalMuestraSuAvance()
+        Dim home As New frmHome
+        home.Show()
+        Espera(Function() Form.ActiveForm Is home)
+        AlAbrir(Of frmEvaluacionGeneralPrincipios)(Sub(f)
+                                                       f.lookPrincipio.EditValue = 1
+                                                       f.cmbPresente.SelectedItem = "SI"
+                                                       f.cmbFuncionamiento.SelectedItem = "ALTO"
+                                                       f.txtExplicacionPresente.Text = "Presente"
+                                                       f.txtExplicacionFuncion.Text = "Funciona"
+                                                       f.txtExplicacion.Text = "Conclusión"
+                                                       f.btnGuardar.PerformClick()
+                                                   End Sub)
+        home.btnprinci1.PerformClick()
+        Espera(Function() home.btnprinci1.Text.EndsWith("20%"))
+        Assert.Equal({"Se ha registrado correctamente la evaluación del Principio"}, Mensajes)
+        Assert.EndsWith("20%", home.btnprinci1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub BorrarLaBaseDespuesDeUnComponenteRefrescaLosCinco()
+        For Each p In {13, 14, 15}
+            EvaluaPrincipio(4, p, "AVANZADO")
+        Next
+        EvaluaPrincipio(5, 16, "AVANZADO")
+        EvaluaPrincipio(5, 17, "AVANZADO")
+        EvaluaComponente(4, "AVANZADO")
+        EvaluaComponente(5, "AVANZADO")
+        Dim home As New frmHome
+        home.Show()
+        Espera(Function() home.btncompo5.Enabled)
+        AlAbrir(Of frmEvaluacionGeneralComponentes)(Sub(f)
+                                                    End Sub)
+        home.btncompo4.PerformClick()
+        Respuesta = DialogResult.Yes
+        home.barBorrar.PerformClick()
+        Espera(Function() Not home.btncompo5.Enabled)
+        Assert.Contains("Base de datos borrada correctamente", Mensajes)
+        For Each boton In {home.btncompo1, home.btncompo2, home.btncompo3, home.btncompo4, home.btncompo5}
+            Assert.False(boton.Enabled)
+            Assert.EndsWith(" 0%", boton.Text)
+        Next
+    End Sub
+
 End Class
