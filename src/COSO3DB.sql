@@ -46,6 +46,10 @@ CREATE TABLE PrincipioEvaluado (
     nivelMadurez TEXT
 );
 
+-- A component's evaluated principles are read through this index, so they come in principle
+-- order, the order of the report template's rows.
+CREATE INDEX PrincipioEvaluadoPorComponente ON PrincipioEvaluado (idComponente, idPrincipio);
+
 CREATE TABLE ComponenteEvaluado (
     Id INTEGER PRIMARY KEY,
     idComponente INTEGER,

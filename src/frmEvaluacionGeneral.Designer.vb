@@ -471,12 +471,12 @@ Partial Class frmEvaluacionGeneral
         Me.LayoutControlItem30.Control = Me.cbFunciona
         Me.LayoutControlItem30.Location = New System.Drawing.Point(0, 296)
         Me.LayoutControlItem30.Size = New System.Drawing.Size(480, 24)
-        Me.LayoutControlItem30.Text = "¿Los componentes están presentes y funcionando?"
+        Me.LayoutControlItem30.Text = "¿Los componentes funcionan juntos de manera integrada?"
         Me.LayoutControlItem30.TextSize = New System.Drawing.Size(310, 13)
         Me.LayoutControlItem31.Control = Me.cbEfectivo
         Me.LayoutControlItem31.Location = New System.Drawing.Point(480, 296)
         Me.LayoutControlItem31.Size = New System.Drawing.Size(480, 24)
-        Me.LayoutControlItem31.Text = "¿Operan juntos de manera integrada?"
+        Me.LayoutControlItem31.Text = "¿El sistema de control interno es efectivo?"
         Me.LayoutControlItem31.TextSize = New System.Drawing.Size(310, 13)
         Me.LayoutControlItem32.Control = Me.cbFuncionamiento
         Me.LayoutControlItem32.Location = New System.Drawing.Point(0, 320)

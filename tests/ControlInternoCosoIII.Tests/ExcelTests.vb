@@ -53,4 +53,22 @@ Public Class ExcelTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub CadaPrincipioQuedaEnSuFilaAunqueSeEvalueEnOtroOrden()
+        EvaluaPrincipio(1, 2, "INICIAL")
+        EvaluaPrincipio(1, 1, "AVANZADO")
+        Dim archivo = Path.Combine(Carpeta, "reporte.xlsx")
+        Dim worker As New System.ComponentModel.BackgroundWorker With {.WorkerReportsProgress = True}
+        Assert.True(New Reportes(Reportes.TIPO_REPORTE.Completo).generarReporte(worker, archivo))
+
+        Using libro As New XLWorkbook(archivo)
+            Dim resumen = libro.Worksheet("Resumen de Evaluación")
+            Assert.Equal({"", "", "", "X"}, Enumerable.Range(6, 4).Select(Function(c) resumen.Cell(11, c).GetString()))
+            Assert.Equal({"", "X", "", ""}, Enumerable.Range(6, 4).Select(Function(c) resumen.Cell(12, c).GetString()))
+            Dim entorno = libro.Worksheet("Eval. Entorno de Control")
+            Assert.Equal("AVANZADO", entorno.Cell(16, 7).GetText())
+            Assert.Equal("INICIAL", entorno.Cell(17, 7).GetText())
+        End Using
+    End Sub
+
 End Class
