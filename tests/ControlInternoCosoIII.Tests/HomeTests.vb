@@ -69,16 +69,6 @@ Public Class HomeTests
         Assert.Equal(84, EvaluacionGeneral.obtieneTotalInteres())
     End Sub
 
-    ''' <summary>Runs the message loop, as the program's own does, until hecho holds or five seconds pass.</summary>
-    Private Shared Sub Espera(hecho As Func(Of Boolean))
-        Dim limite = Date.Now.AddSeconds(5)
-        Do Until hecho() OrElse Date.Now > limite
-            Application.DoEvents()
-            Application.RaiseIdle(EventArgs.Empty)
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
     <Fact>
     Public Sub AlCerrarLaEvaluacionDeUnPrincipioLaPantallaPrincipalMuestraSuAvance()
         Dim home As New frmHome

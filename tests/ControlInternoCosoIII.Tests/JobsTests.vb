@@ -271,10 +271,7 @@ Public Class JobsTests
         evaluacion.insertarEvaluacion()
         ArchivoElegido = Path.Combine(Carpeta, "reporte.xlsx")
         reportes.tileReporteCompleto.PerformClick()
-        Dim limite = Now.AddSeconds(60)
-        While reportes.BackgroundWorker1.IsBusy AndAlso Now < limite
-            Application.DoEvents()
-        End While
+        Espera(Function() Not reportes.BackgroundWorker1.IsBusy, 60)
         Assert.True(File.Exists(ArchivoElegido))
         Assert.Equal(100, reportes.ProgressBar1.Value)
         Assert.Contains("El reporte fue generado correctamente", Mensajes)

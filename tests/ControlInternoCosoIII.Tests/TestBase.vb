@@ -65,6 +65,16 @@ Public MustInherit Class TestBase
                                End Sub
     End Sub
 
+    ''' <summary>Runs the message loop, as the program's own does, until hecho holds or the seconds pass.</summary>
+    Protected Shared Sub Espera(hecho As Func(Of Boolean), Optional segundos As Integer = 5)
+        Dim limite = Date.Now.AddSeconds(segundos)
+        Do Until hecho() OrElse Date.Now > limite
+            Application.DoEvents()
+            Application.RaiseIdle(EventArgs.Empty)
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
     Protected Function Deficiencia(idComponente As Integer, idPrincipio As Integer, idPunto As Integer, numero As String) As Integer
         Dim d As New DeficienciaControl With {.idComponente = idComponente, .idPrincipio = idPrincipio, .idPuntoInteres = idPunto,
             .descripcion = "Deficiencia " & numero, .correlativo = numero, .planFecha = "2026-12-31", .planMedidas = "Corregirla",
