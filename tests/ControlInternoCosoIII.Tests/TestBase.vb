@@ -13,6 +13,8 @@ Public MustInherit Class TestBase
     ''' <summary>The file each open or save dialog is answered with; Nothing cancels it.</summary>
     Protected ArchivoElegido As String
     Private WithEvents cierraMensajes As New Timer With {.Interval = 50, .Enabled = True}
+    ''' <summary>How many ticks each message box has waited for the focus.</summary>
+    Private ReadOnly esperandoFoco As New Dictionary(Of Form, Integer)
 
     Sub New()
         Directory.CreateDirectory(Carpeta)
@@ -29,6 +31,10 @@ Public MustInherit Class TestBase
     Private Sub cierraMensajes_Tick(sender As Object, e As EventArgs) Handles cierraMensajes.Tick
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             If f.GetType().Name.Contains("MessageBox") Then
+                ' A box is answered once it has the focus, as a person answers it, since the screens refresh when
+                ' it hands the focus back; one that gets no focus is answered after two seconds.
+                esperandoFoco(f) = If(esperandoFoco.ContainsKey(f), esperandoFoco(f), 0) + 1
+                If f IsNot Form.ActiveForm AndAlso esperandoFoco(f) < 40 Then Continue For
                 Dim texto = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Mensajes.Add(If(texto Is Nothing, f.Text, CStr(texto.GetValue(f))))
                 f.DialogResult = Respuesta
