@@ -43,10 +43,11 @@ Public Class AccesoDatos
             conConexion.Close()
         Catch exc As Exception
             MsgBox("Error en operación de lectura :" & exc.Message & " QUERY: " & consulta, MsgBoxStyle.Critical)
-
+            conConexion.Close()
+            ' The failure goes on to the caller, which would otherwise read a DataSet with no tables.
+            Throw
         End Try
 
-        ' After a failed read the DataSet has no tables.
         Return ds
 
     End Function
@@ -59,6 +60,8 @@ Public Class AccesoDatos
             Dim comm As New SQLiteCommand(consulta, conConexion)
             Dim numeroRegistros As Integer
             numeroRegistros = comm.ExecuteNonQuery
+            comm.Dispose()
+            conConexion.Close()
 
             If enviar_mensajes = True Then
                 ' Zero affected rows counts as failure when messages are enabled.
@@ -70,11 +73,10 @@ Public Class AccesoDatos
                     Return False
                 End If
             Else
-                comm.Dispose()
-                conConexion.Close()
                 Return True
             End If
         Catch exc As Exception
+            conConexion.Close()
             If (enviar_mensajes) Then
                 MsgBox("No fué posible realizar la operación solicitada query: " & exc.Message)
             End If

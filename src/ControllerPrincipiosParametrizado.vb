@@ -293,8 +293,9 @@ Public Class ControllerPrincipiosParametrizado
                 MsgBox("Se ha registrado correctamente la evaluación del Principio", MsgBoxStyle.Information)
             Else
                 'insertar
-                ep.InsertarEvaluacionPrincipio()
-                MsgBox("Se ha registrado correctamente la evaluación del Principio", MsgBoxStyle.Information)
+                If ep.InsertarEvaluacionPrincipio() Then
+                    MsgBox("Se ha registrado correctamente la evaluación del Principio", MsgBoxStyle.Information)
+                End If
             End If
         End With
     End Sub

@@ -305,7 +305,7 @@ Public Class EvaluacionPrincipios
         misDatos = datos.QueryAccess(query)
         Return misDatos
     End Function
-    Public Sub InsertarEvaluacionPrincipio()
+    Public Function InsertarEvaluacionPrincipio() As Boolean
         Try
             ' Id is left to the database, and this object's id is not refreshed after the insert.
             query = "INSERT INTO PrincipioEvaluado (idComponente,idPrincipio,explicacion,presente,explicacionPresente,funciona,explicacionFuncionamiento,nivelMadurez)" _
@@ -317,11 +317,12 @@ Public Class EvaluacionPrincipios
             datos.conectar()
             datos.QueryAccess(query)
         Catch ex As Exception
-            ' The exception is shown and swallowed, so the caller cannot tell a failed insert from
-            ' a successful one.
+            ' The exception is shown here, and False tells the caller that nothing was saved.
             MsgBox("Error al Insertar la Evaluación " + ex.Message)
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
     Private Function obtenerEvaluacionPrincipio() As DataSet
 
         Try

@@ -28,9 +28,9 @@ Public Class controllerFrmAgregarDeficiencia
                     End If
                     If agregarDatos.AgregarDeficiencia() Then
                         MsgBox("Deficiencia agregada correctamente")
+                        registrarPuntoParaEvaluacion()
+                        frm.Close()
                     End If
-                    registrarPuntoParaEvaluacion()
-                    frm.Close()
                 End With
             End If
         End With
