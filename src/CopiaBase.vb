@@ -2,6 +2,9 @@ Imports System.Data.SQLite
 
 Public Class CopiaBase
 
+    ' False once any part fails, so the closing message does not tell of a full update.
+    Private copiaCompleta As Boolean = True
+
     Sub CopiarBaseCompleta()
         'actualiza Deficiencias
         copiaDeficiencias()
@@ -21,7 +24,11 @@ Public Class CopiaBase
         'copia Nuevoas Puntos de Interes
         copiarPuntoInteres()
 
-        MsgBox("Se han Actualizados los Registros", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Atención")
+        If copiaCompleta Then
+            MsgBox("Se han Actualizados los Registros", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Atención")
+        Else
+            MsgBox("No fue posible actualizar todos los Registros", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Atención")
+        End If
 
     End Sub
 
@@ -36,11 +43,12 @@ Public Class CopiaBase
             If criterio.listaCompletaDeficiencias.Count > 0 Then
                 For Each def As DeficienciaControl In criterio.listaCompletaDeficiencias
                     deficiencia = def
-                    deficiencia.copiaDeficiencia()
+                    If Not deficiencia.copiaDeficiencia() Then copiaCompleta = False
                 Next
             End If
         Catch ex As Exception
-
+            MsgBox("Error al copiar las Deficiencias " & ex.Message)
+            copiaCompleta = False
         End Try
     End Sub
 
@@ -53,11 +61,12 @@ Public Class CopiaBase
             If evaluacionComponente.ListaCompletaComponentes.Count > 0 Then
                 For Each comp As EvaluacionComponentes In evaluacionComponente.ListaCompletaComponentes
                     componente = comp
-                    componente.copiaComponente()
+                    If Not componente.copiaComponente() Then copiaCompleta = False
                 Next
             End If
         Catch ex As Exception
-
+            MsgBox("Error al copiar las Evaluaciones de Componentes " & ex.Message)
+            copiaCompleta = False
         End Try
     End Sub
 
@@ -68,10 +77,11 @@ Public Class CopiaBase
             evaluacionGeneral = New EvaluacionGeneral
             evaluacionGeneral.seleccionaEvaluacion()
 
-            evaluacionGeneral.copiarEvaluacionGral()
+            If Not evaluacionGeneral.copiarEvaluacionGral() Then copiaCompleta = False
 
         Catch ex As Exception
-
+            MsgBox("Error al copiar la Evaluación General " & ex.Message)
+            copiaCompleta = False
         End Try
 
     End Sub
@@ -87,12 +97,13 @@ Public Class CopiaBase
             If evalPrincipio.listaCompletaPrincipios.Count > 0 Then
                 For Each prin As EvaluacionPrincipios In evalPrincipio.listaCompletaPrincipios
                     principio = prin
-                    principio.copiarPrincipio()
+                    If Not principio.copiarPrincipio() Then copiaCompleta = False
                 Next
             End If
 
         Catch ex As Exception
-
+            MsgBox("Error al copiar las Evaluaciones de Principios " & ex.Message)
+            copiaCompleta = False
         End Try
     End Sub
 
@@ -110,7 +121,8 @@ Public Class CopiaBase
             End If
 
         Catch ex As Exception
-
+            MsgBox("Error al copiar las Evaluaciones de Puntos de Interés " & ex.Message)
+            copiaCompleta = False
         End Try
     End Sub
 
@@ -122,11 +134,12 @@ Public Class CopiaBase
             puntoInt.seleccionaPuntos()
             For Each punto As PuntoInteres In puntoInt.listaCompletaPuntos
                 If punto.id > 84 Then
-                    punto.copiaPuntoInteres()
+                    If Not punto.copiaPuntoInteres() Then copiaCompleta = False
                 End If
             Next
         Catch ex As Exception
-
+            MsgBox("Error al copiar los Puntos de Interés " & ex.Message)
+            copiaCompleta = False
         End Try
     End Sub
 

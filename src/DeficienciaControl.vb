@@ -74,12 +74,13 @@ Public Class DeficienciaControl
     Public Function AgregarDeficiencia() As Boolean
 
         Try
-            descripcion = Replace(descripcion, "'", "''")
-            planMedidas = Replace(planMedidas, "'", "''")
-            planResponsable = Replace(planResponsable, "'", "''")
-            consideracionGravedad = Replace(consideracionGravedad, "'", "''")
-            planFecha = Replace(planFecha, "'", "''")
-            esGrave = Replace(esGrave, "'", "''")
+            ' Escaped copies for the SQL text, so the properties keep what was typed.
+            Dim descripcion As String = Replace(Me.descripcion, "'", "''")
+            Dim planMedidas As String = Replace(Me.planMedidas, "'", "''")
+            Dim planResponsable As String = Replace(Me.planResponsable, "'", "''")
+            Dim consideracionGravedad As String = Replace(Me.consideracionGravedad, "'", "''")
+            Dim planFecha As String = Replace(Me.planFecha, "'", "''")
+            Dim esGrave As String = Replace(Me.esGrave, "'", "''")
             query = "INSERT INTO DeficienciasControl  (idComponente, idPrincipio, idPuntoInteres, descripcion,correlativo,  planFecha  , planMedidas, planResponsable, esGrave , consideracionGravedad )values ( " & idComponente.ToString() & " , " & idPrincipio.ToString() & " , " & idPuntoInteres.ToString() & " , '" & descripcion & "' , " & correlativo & " , '" & planFecha & "' , '" & planMedidas & "' , '" & planResponsable & "' , '" & esGrave & "' , '" & consideracionGravedad & "')"
             datos.conectar()
             datos.QueryAccess(query)
@@ -251,14 +252,15 @@ Public Class DeficienciaControl
 
     Public Function copiaDeficiencia() As Boolean
         Try
-            descripcion = Replace(descripcion, "'", "''")
-            planMedidas = Replace(planMedidas, "'", "''")
-            planResponsable = Replace(planResponsable, "'", "''")
-            consideracionGravedad = Replace(consideracionGravedad, "'", "''")
-            planFecha = Replace(planFecha, "'", "''")
-            esGrave = Replace(esGrave, "'", "''")
-            comentarioControlCompensacion = Replace(comentarioControlCompensacion, "'", "''")
-            descripcionRelacionOtroPrincipio = Replace(descripcionRelacionOtroPrincipio, "'", "''")
+            ' Escaped copies for the SQL text, so the properties keep what was read.
+            Dim descripcion As String = Replace(Me.descripcion, "'", "''")
+            Dim planMedidas As String = Replace(Me.planMedidas, "'", "''")
+            Dim planResponsable As String = Replace(Me.planResponsable, "'", "''")
+            Dim consideracionGravedad As String = Replace(Me.consideracionGravedad, "'", "''")
+            Dim planFecha As String = Replace(Me.planFecha, "'", "''")
+            Dim esGrave As String = Replace(Me.esGrave, "'", "''")
+            Dim comentarioControlCompensacion As String = Replace(Me.comentarioControlCompensacion, "'", "''")
+            Dim descripcionRelacionOtroPrincipio As String = Replace(Me.descripcionRelacionOtroPrincipio, "'", "''")
             query = "INSERT INTO DeficienciasControl  (idComponente, idPrincipio, idPuntoInteres, descripcion,correlativo, " &
                 "planFecha  , planMedidas, planResponsable, esGrave , consideracionGravedad,Comentarios,DeficienciaRelacionada )values ( " &
                 idComponente.ToString() & " , " & idPrincipio.ToString() & " , " & idPuntoInteres.ToString() & " , '" & descripcion & "' , " & correlativo & " , '" & planFecha & "' , '" & planMedidas & "' , '" & planResponsable & "' , '" & esGrave & "' , '" &

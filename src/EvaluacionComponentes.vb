@@ -561,7 +561,7 @@ Public Class EvaluacionComponentes
     ''' what sends the row to the temporary database. There is no success message, so calling it for
     ''' each item of ListaCompletaComponentes shows no prompt per row. Only errors are shown.
     ''' </summary>
-    Public Sub copiaComponente()
+    Public Function copiaComponente() As Boolean
         Try
             query = "INSERT INTO ComponenteEvaluado (idComponente,NivelMadurez,Explicacion,Presente,PresenteExplicacion,Funcionamiento,numeroNivel,FuncionamientoExplicacion) " + _
                 "VALUES (" & idComponente.ToString & " , '" & textoSql(madurezComponente) & "' , '" & textoSql(explicacionConclusion) & "' , '" & textoSql(presente) & "' , '" & textoSql(presenteExplicacion) & "' , '" & textoSql(funcionamiento) & "' ,'" & nivelMadurez & "' ,'" & textoSql(funcionamientoExplicacion) & "')"
@@ -571,6 +571,8 @@ Public Class EvaluacionComponentes
             datos.QueryAccess(query)
         Catch ex As Exception
             MsgBox("Error al Insertar la Evaluación " + ex.Message)
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
 End Class

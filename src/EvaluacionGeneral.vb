@@ -281,16 +281,18 @@ Public Class EvaluacionGeneral
         Return ds.Tables(0)(0)(0)
     End Function
 
-    Public Sub copiarEvaluacionGral()
+    Public Function copiarEvaluacionGral() As Boolean
         Try
             query = "INSERT INTO EvaluacionGeneral (Operaciones,Informacion,Cumplimiento,MadurezSistema,FuncionanJuntos,esEfectivo,Fundamentos,Ministerio,Servicio,Subservicio) " &
-            "VALUES ('" + textoSQL(operaciones) + "' , '" + textoSQL(informacion) + "' , '" + textoSQL(cumplimiento) + "' , '" + textoSQL(madurez) + "' , '" + textoSQL(funcionamiento) + "' , '" + textoSQL(efectivo) + "' ,' " + textoSQL(conclusion) + "' ,'" + textoSQL(ministerio) + "' ,'" + textoSQL(servicio) + "' ,'" + textoSQL(subServicio) + "' )"
+            "VALUES ('" + textoSQL(operaciones) + "' , '" + textoSQL(informacion) + "' , '" + textoSQL(cumplimiento) + "' , '" + textoSQL(madurez) + "' , '" + textoSQL(funcionamiento) + "' , '" + textoSQL(efectivo) + "' ,'" + textoSQL(conclusion) + "' ,'" + textoSQL(ministerio) + "' ,'" + textoSQL(servicio) + "' ,'" + textoSQL(subServicio) + "' )"
             datos.conectarBaseTemp()
             datos.QueryAccess(query)
         Catch ex As Exception
             MsgBox("Error en copiarEvaluacionGral " & ex.Message)
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
 
     ''' <summary>
     ''' Doubles single quotes so the value stays inside its '...' literal. For example, O'Brien

@@ -568,7 +568,7 @@ Public Class EvaluacionPrincipios
 
 
     End Sub
-    Public Sub copiarPrincipio()
+    Public Function copiarPrincipio() As Boolean
         Try
             query = "INSERT INTO PrincipioEvaluado (idComponente,idPrincipio,explicacion,presente,explicacionPresente,funciona,explicacionFuncionamiento,nivelMadurez)" _
             + " VALUES (" + idcomponente.ToString + " , " _
@@ -583,7 +583,9 @@ Public Class EvaluacionPrincipios
             datos.QueryAccess(query)
         Catch ex As Exception
             MsgBox("Error al Insertar la Evaluación " + ex.Message)
+            Return False
         End Try
-    End Sub
+        Return True
+    End Function
 
 End Class

@@ -157,7 +157,7 @@ Public Class PuntoInteres
     Try
       ' Single quotes are doubled so that text with an apostrophe stays inside the SQL literal,
       ' for example l'acceso becomes l''acceso.
-      Me.query = "INSERT INTO PuntoInteres  (nombreCorto, descripcion, estado, idPrincipio)values ( '" & Replace(Me.nombre, "'", "''") & "' , '" & Replace(Me.descripcion, "'", "''") & " ', " & Me.estado.ToString & ", " & Me.idPrincipio.ToString & ")"
+      Me.query = "INSERT INTO PuntoInteres  (nombreCorto, descripcion, estado, idPrincipio)values ( '" & Replace(Me.nombre, "'", "''") & "' , '" & Replace(Me.descripcion, "'", "''") & "', " & Me.estado.ToString & ", " & Me.idPrincipio.ToString & ")"
       Me.datos.conectar()
       Me.datos.QueryAccess(Me.query)
     Catch ex As Exception
@@ -192,17 +192,19 @@ Public Class PuntoInteres
     End If
   End Sub
 
-  Public Sub copiaPuntoInteres()
+  Public Function copiaPuntoInteres() As Boolean
     Try
-      Me.query = "INSERT INTO PuntoInteres  (nombreCorto, descripcion, estado, idPrincipio)values ( '" & Replace(Me.nombre, "'", "''") & "' , '" & Replace(Me.descripcion, "'", "''") & " ', " & Me.estado.ToString & ", " & Me.idPrincipio.ToString & ")"
+      Me.query = "INSERT INTO PuntoInteres  (nombreCorto, descripcion, estado, idPrincipio)values ( '" & Replace(Me.nombre, "'", "''") & "' , '" & Replace(Me.descripcion, "'", "''") & "', " & Me.estado.ToString & ", " & Me.idPrincipio.ToString & ")"
       ' This is the same insert as AgregarPuntoInteres, but it is run against the temporary
       ' database.
       Me.datos.conectarBaseTemp()
       Me.datos.QueryAccess(Me.query)
     Catch ex As Exception
       MsgBox("Error al Insertar Punto de Interés " & ex.Message)
+      Return False
     End Try
-  End Sub
+    Return True
+  End Function
 
   Public Sub seleccionaPuntos()
     Dim ds As New DataSet

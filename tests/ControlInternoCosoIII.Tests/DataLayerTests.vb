@@ -85,4 +85,17 @@ Public Class DataLayerTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub UnaCopiaQueFallaNoSeDaPorBuena()
+        ' A base of another version, here one without a column the copy reads.
+        Consulta("ALTER TABLE DeficienciasControl DROP COLUMN Referencia")
+        Try
+            Call New CopiaBase().CopiarBaseCompleta()
+            Assert.Contains("No fue posible actualizar todos los Registros", Mensajes)
+            Assert.DoesNotContain("Se han Actualizados los Registros", Mensajes)
+        Finally
+            AdministracionBD.reemplazaArchivoTMPBase()
+        End Try
+    End Sub
+
 End Class
