@@ -398,7 +398,7 @@ Public Class EvaluacionComponentes
     Public Sub actualizaEvaluacionComponente()
         Try
             query = "UPDATE ComponenteEvaluado " + _
-                  "SET NivelMadurez = '" & textoSql(madurezComponente) & "', Explicacion = '" & textoSql(explicacionConclusion) & "', Presente = '" & textoSql(presente) & "', PresenteExplicacion = '" & textoSql(presenteExplicacion) & "', funcionamiento = '" & textoSql(funcionamiento) & "', funcionamientoExplicacion = '" & textoSql(funcionamientoExplicacion) & "' " + _
+                  "SET NivelMadurez = '" & textoSql(madurezComponente) & "', Explicacion = '" & textoSql(explicacionConclusion) & "', Presente = '" & textoSql(presente) & "', PresenteExplicacion = '" & textoSql(presenteExplicacion) & "', funcionamiento = '" & textoSql(funcionamiento) & "', funcionamientoExplicacion = '" & textoSql(funcionamientoExplicacion) & "', numeroNivel = '" & nivelMadurez & "' " + _
                   "WHERE idComponente = " & idComponente & ""
             datos.conectar()
             datos.QueryAccess(query)

@@ -119,6 +119,7 @@ Public Class controllerEvaluacionComponente
             componente.funcionamientoExplicacion = frm.txtExplicacionFuncionamiento.Text
             componente.presente = frm.cbPresente.SelectedItem
             componente.funcionamiento = frm.cbFuncion.SelectedItem
+            componente.nivelMadurez = madurezToNumero(frm.txtMadurez.Text)
             componente.actualizaEvaluacionComponente()
             ' Reloads so the form shows what was stored.
             Me.cargarEvaluacion()

@@ -157,10 +157,11 @@ Public Class JobsTests
         otra.cbFuncion.SelectedItem = "Alto"
         otra.btnGuardar.PerformClick()
         Assert.Equal("Se ha registrado satisfactoriamente la evaluación del Componente", Mensajes.Last())
-        Dim filas = Consulta("SELECT NivelMadurez, Explicacion FROM ComponenteEvaluado WHERE idComponente = 2").Rows
+        Dim filas = Consulta("SELECT NivelMadurez, Explicacion, numeroNivel FROM ComponenteEvaluado WHERE idComponente = 2").Rows
         Assert.Equal(1, Consulta("SELECT * FROM ComponenteEvaluado").Rows.Count)
         Assert.Equal("AVANZADO", filas(0)(0))
         Assert.Equal("Conclusión de l'auditor", filas(0)(1))
+        Assert.Equal(4L, filas(0)(2))
     End Sub
 
     <Fact>
