@@ -53,9 +53,10 @@ Public Class controllerFrmAdminDeficiencias
 
     Public Sub recorerCorrelativos()
         Dim correlativo As Integer = 0
-        For i As Integer = 0 To frm.GridView1.DataRowCount - 1
+        ' Every stored deficiency, in its number's order, whatever the grid filters or sorts.
+        For Each fila As DataRow In consulta.selectAll().Tables(0).Rows
             correlativo = correlativo + 1
-            consulta.id = frm.GridView1.GetRowCellDisplayText(i, "Id")
+            consulta.id = fila("Id")
             consulta.ActualizarCorrelativos(correlativo)
         Next
     End Sub
@@ -141,7 +142,7 @@ Public Class controllerFrmAdminDeficiencias
     Public Sub BuscaComponente()
 
         If frm.GridView1.ActiveFilterString.IndexOf("[Componente]") > -1 Then
-            frm.GridView1.ActiveFilterString = Replace(Me.frm.GridView1.ActiveFilterString, filtroComponente, frm.cbbComponente.Text)
+            frm.GridView1.ActiveFilterString = Replace(Me.frm.GridView1.ActiveFilterString, "[Componente] = '" & filtroComponente & "'", "[Componente] = '" & frm.cbbComponente.Text & "'")
             filtroComponente = frm.cbbComponente.Text
         Else
             filtroComponente = frm.cbbComponente.Text
@@ -158,7 +159,7 @@ Public Class controllerFrmAdminDeficiencias
     Public Sub BuscaPrincipio()
 
         If frm.GridView1.ActiveFilterString.IndexOf("[Principio]") > -1 Then
-            frm.GridView1.ActiveFilterString = Replace(Me.frm.GridView1.ActiveFilterString, filtroPrincipio, frm.cbbPrincipio.Text)
+            frm.GridView1.ActiveFilterString = Replace(Me.frm.GridView1.ActiveFilterString, "[Principio] = '" & filtroPrincipio & "'", "[Principio] = '" & frm.cbbPrincipio.Text & "'")
             filtroPrincipio = frm.cbbPrincipio.Text
         Else
             filtroPrincipio = frm.cbbPrincipio.Text
@@ -174,7 +175,7 @@ Public Class controllerFrmAdminDeficiencias
     Public Sub BuscaInteres()
 
         If frm.GridView1.ActiveFilterString.IndexOf("[Punto de Interes]") > -1 Then
-            frm.GridView1.ActiveFilterString = Replace(Me.frm.GridView1.ActiveFilterString, filtroPunto, frm.cbbInteres.Text)
+            frm.GridView1.ActiveFilterString = Replace(Me.frm.GridView1.ActiveFilterString, "[Punto de Interes] = '" & filtroPunto & "'", "[Punto de Interes] = '" & frm.cbbInteres.Text & "'")
             filtroPunto = frm.cbbInteres.Text
         Else
 
@@ -191,7 +192,7 @@ Public Class controllerFrmAdminDeficiencias
     Public Sub BuscaGravedad()
 
         If frm.GridView1.ActiveFilterString.IndexOf("[es Grave]") > -1 Then
-            frm.GridView1.ActiveFilterString = Replace(Me.frm.GridView1.ActiveFilterString, filtroCritico, frm.cbbGrave.SelectedValue)
+            frm.GridView1.ActiveFilterString = Replace(Me.frm.GridView1.ActiveFilterString, "[es Grave] = '" & filtroCritico & "'", "[es Grave] = '" & frm.cbbGrave.SelectedValue & "'")
             filtroCritico = frm.cbbGrave.SelectedValue
         Else
             filtroCritico = frm.cbbGrave.SelectedValue

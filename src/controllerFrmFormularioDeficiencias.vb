@@ -22,7 +22,7 @@ Public Class controllerFrmFormularioDeficiencias
             .txtmedidas.Text = deficiencia.planMedidas
             .DateEdit1.Text = deficiencia.planFecha
             .txtresponsable.Text = deficiencia.planResponsable
-            .cbGrave.SelectedText = deficiencia.esGrave
+            .cbGrave.SelectedItem = deficiencia.esGrave
         End With
 
     End Sub

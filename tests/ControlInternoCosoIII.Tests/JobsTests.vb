@@ -105,6 +105,20 @@ Public Class JobsTests
     End Sub
 
     <Fact>
+    Public Sub EliminarConElFiltroPuestoNumeraDeNuevoTodoElRegistro()
+        Deficiencia(1, 1, 1, "1")
+        Deficiencia(2, 6, 21, "2")
+        Deficiencia(2, 6, 21, "3")
+        Dim registro As New frmAdminDeficiencias
+        registro.Show()
+        registro.cbbComponente.Text = "Evaluación de Riesgos"
+        Respuesta = DialogResult.Yes
+        registro.btnEliminar.PerformClick()
+        Dim numeros = Consulta("SELECT correlativo FROM DeficienciasControl ORDER BY Id").Rows.Cast(Of DataRow)().Select(Function(f) CInt(f(0)))
+        Assert.Equal({1, 2}, numeros)
+    End Sub
+
+    <Fact>
     Public Sub LaEvaluacionDeUnPrincipioPideSusCamposSeGuardaYSeModifica()
         Dim f As New frmEvaluacionGeneralPrincipios(1)
         f.Show()
