@@ -35,14 +35,15 @@ Public Class EvaluacionPuntoInteres
 
     Private Sub mapearCampos(ds As DataSet)
 
-        ' Only the first row is read. Further rows for the same idPuntoInteres are ignored.
+        ' Only the first row is read. Further rows for the same idPuntoInteres are ignored. NULL
+        ' text columns become "".
         If (ds.Tables(0).Rows.Count() <> 0) Then
             Me.id = ds.Tables(0)(0)("Id")
-            Me.nivelMadurez = ds.Tables(0)(0)("NivelMadurez")
-            Me.funcionamiento = ds.Tables(0)(0)("Funcionamiento")
-            Me.presente = ds.Tables(0)(0)("Presente")
-            Me.resumenControles = ds.Tables(0)(0)("ResumenControles")
-            Me.referencias = ds.Tables(0)(0)("Referencias")
+            Me.nivelMadurez = ds.Tables(0)(0)("NivelMadurez").ToString()
+            Me.funcionamiento = ds.Tables(0)(0)("Funcionamiento").ToString()
+            Me.presente = ds.Tables(0)(0)("Presente").ToString()
+            Me.resumenControles = ds.Tables(0)(0)("ResumenControles").ToString()
+            Me.referencias = ds.Tables(0)(0)("Referencias").ToString()
         Else
             mapearSinEvaluacion()
         End If

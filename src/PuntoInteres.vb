@@ -23,12 +23,11 @@ Public Class Principio
 
   Private Sub mapearCampos(ds As DataSet)  ' DESDE TABLA
 
-    ' Only the table count is checked, so the id must match an existing row before the first row
-    ' is read.
-    If Not ds.Tables.Count = 0 Then
-      Me.nombre = ds.Tables(0)(0).Item("nombreCorto")
+    ' An id with no row takes the empty branch; a NULL column is read as "".
+    If Not ds.Tables(0).Rows.Count = 0 Then
+      Me.nombre = ds.Tables(0)(0).Item("nombreCorto").ToString()
 
-      Me.descripcion = ds.Tables(0)(0).Item("descripcion")
+      Me.descripcion = ds.Tables(0)(0).Item("descripcion").ToString()
 
     Else
       ' This overrides the id set by the constructor, leaving 0 as the sign that nothing was
@@ -64,6 +63,7 @@ Public Class Principio
       Dim acceso As New AccesoDatos
       acceso.conectar()
       ds = acceso.QueryAccess(query)
+      If ds.Tables(0).Rows.Count = 0 Then Return ""
       Dim nombre As String = ds.Tables(0)(0).Item("nombreCorto")
       Return nombre
     End If
@@ -178,7 +178,7 @@ Public Class PuntoInteres
   End Function
 
   Private Sub mapearCampos(ds As DataSet)  ' DESDE TABLA
-    If Not ds.Tables.Count = 0 Then
+    If Not ds.Tables(0).Rows.Count = 0 Then
       ' Each column is copied only when it is not DBNull, so null columns keep the property
       ' defaults (0 or Nothing).
       If Not ds.Tables(0)(0).Item("Id") Is DBNull.Value Then Me.id = ds.Tables(0)(0).Item("Id")

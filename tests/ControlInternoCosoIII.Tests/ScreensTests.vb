@@ -34,6 +34,11 @@ Public Class ScreensTests
         Assert.Equal("SI", otra.cmbPresente.SelectedItem)
         Assert.Equal("MEDIO", otra.cmbFuncionamiento.SelectedItem)
         Assert.Equal("Controles de l'área", otra.txtresumen.Text)
+        ' A point whose evaluation row has no answers (NULL columns) opens with its name.
+        Consulta("INSERT INTO EvaluacionPuntoInteres (idPuntoInteres) VALUES (2)")
+        Dim sinRespuestas As New frmEvaluacionPuntoInteres(2)
+        sinRespuestas.Show()
+        Assert.Equal(Consulta("SELECT nombreCorto FROM PuntoInteres WHERE Id = 2").Rows(0)(0), sinRespuestas.lblPunto.Text)
     End Sub
 
     <Fact>
