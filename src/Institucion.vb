@@ -10,26 +10,29 @@ Public Class Institucion
     Dim oExcel As Excel.Application
     Dim oBook As Excel.Workbook
     Dim oSheet As Excel.Worksheet
+    Dim archivoTemporal As String
 
     Public Sub New()
     End Sub
 
     ''' <summary>
     ''' Opens the embedded workbook only once and reuses it until cierraExcel. The resource is
-    ''' written to a temp file so Excel can open it from disk. Errors are swallowed, which leaves
-    ''' oSheet Nothing.
+    ''' written to a temp file so Excel can open it from disk, and cierraExcel deletes it. An error
+    ''' is shown and Excel released, which leaves oSheet Nothing until a later call opens it.
     ''' </summary>
     Private Sub abreExcel()
         Try
             If oExcel Is Nothing Then
-                Dim tempFile As String = System.IO.Path.GetTempFileName()
-                File.WriteAllBytes(tempFile, My.Resources.Instituciones_actualizadas_para_formatos)
+                archivoTemporal = System.IO.Path.GetTempFileName()
+                File.WriteAllBytes(archivoTemporal, My.Resources.Instituciones_actualizadas_para_formatos)
                 oExcel = New Excel.Application
-                oBook = oExcel.Workbooks.Open(tempFile, , False)
+                oBook = oExcel.Workbooks.Open(archivoTemporal, , False)
                 oSheet = oBook.Worksheets("Instituciones")
             End If
 
         Catch ex As Exception
+            MsgBox("No fue posible abrir el listado de Instituciones " & ex.Message)
+            cierraExcel()
         End Try
     End Sub
 
@@ -38,20 +41,22 @@ Public Class Institucion
     ''' process can exit.
     ''' </summary>
     Public Sub cierraExcel()
-        oBook.Close(False)
+        If oBook IsNot Nothing Then oBook.Close(False)
 
         oSheet = Nothing
         oBook = Nothing
-        oExcel.Quit()
+        If oExcel IsNot Nothing Then oExcel.Quit()
         oExcel = Nothing
         GC.Collect()
         GC.WaitForPendingFinalizers()
         GC.Collect()
+        If archivoTemporal IsNot Nothing Then File.Delete(archivoTemporal)
     End Sub
 
     Public Function ObtieneMinisterios() As List(Of Ministerio)
         abreExcel()
         listaMinisterios = New List(Of Ministerio)
+        If oSheet Is Nothing Then Return listaMinisterios
         Dim ministerio As Ministerio
         ' Ministry names are in column 1, rows 2 to 26, which gives 25 entries.
         For i = 2 To 26
@@ -75,7 +80,7 @@ Public Class Institucion
             ' 2 to 49. Any exception returns Nothing rather than an empty list.
             For numCol = 1 To 27
                 Dim OrangeMinisterio As Excel.Range = oSheet.Cells(1, numCol)
-                If (Trim(nomMinisterio = OrangeMinisterio.Value)) Then
+                If Trim(nomMinisterio) = Trim(OrangeMinisterio.Value) Then
                     columnaMin = numCol
                     Exit For
                 End If
@@ -92,6 +97,7 @@ Public Class Institucion
                 servicio.nombreServicio = Orange.Value
                 listaServicios.Add(servicio)
             Next
+            Return listaServicios
 
         Catch ex As Exception
         End Try
@@ -137,6 +143,7 @@ Public Class Institucion
                     subservicio.nombreSubservicio = Orange.Value
                     listaSubservicios.Add(subservicio)
                 Next
+                Return listaSubservicios
 
             End If ' de If (columnaServicio > 0)
 

@@ -83,7 +83,14 @@ Public Class Reportes
 
         Catch ex As Exception
             MsgBox("Error en generarReporte: " & ex.Message)
+            ' The half-filled copy is closed unsaved, so Excel can quit.
+            oBookDestino.Close(False)
+            oExcelDestino.Quit()
+            oBookDestino = Nothing
+            oExcelDestino = Nothing
             Return False
+        Finally
+            File.Delete(archivoPlantilla)
         End Try
 
     End Function
