@@ -46,7 +46,7 @@ Public Class encriptador
         End While
         strOutputDecrypt = strFileToDecrypt.Substring(0, strFileToDecrypt.Length - 6)
         Dim pasth As String = strFileToDecrypt.Substring(0, lngPos + 1)
-        strOutputDecrypt = strOutputDecrypt.Substring(lngPos + 1)
+        strOutputDecrypt = strOutputDecrypt.Substring(Math.Min(lngPos + 1, strOutputDecrypt.Length))
         strOutputDecrypt = pasth & strOutputDecrypt.Replace("_", ".")
     End Sub
 

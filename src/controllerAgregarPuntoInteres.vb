@@ -138,11 +138,11 @@ Public Class controllerAgregarPuntoInteres
         Else
             frm.btnEliminar.Enabled = True
         End If
-        ' Runs after the focused-row check, so this rule sets the final state: any text in either
-        ' box disables Delete.
+        ' Runs after the focused-row check: any text in either box disables Delete, and with no
+        ' text Delete needs a focused row.
         If frm.txtPunto.Text <> "" Or frm.txtDescripcion.Text <> "" Then
             frm.btnEliminar.Enabled = False
-        Else
+        ElseIf frm.GridView1.GetFocusedRow() IsNot Nothing Then
             frm.btnEliminar.Enabled = True
         End If
     End Sub

@@ -20,6 +20,7 @@ Partial Class frmAddDeficiencias
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
     Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmAddDeficiencias))
+    Me.components = New System.ComponentModel.Container()
     Me.LayoutControl1 = New DevExpress.XtraLayout.LayoutControl()
     Me.btnDeficienciaRapida = New System.Windows.Forms.Button()
     Me.btnPuntoInteres = New DevExpress.XtraEditors.SimpleButton()
@@ -65,8 +66,8 @@ Partial Class frmAddDeficiencias
     Me.LayoutControlItem1 = New DevExpress.XtraLayout.LayoutControlItem()
     Me.EmptySpaceItem9 = New DevExpress.XtraLayout.EmptySpaceItem()
     Me.EmptySpaceItem6 = New DevExpress.XtraLayout.EmptySpaceItem()
-    Me.ToolTip1 = New System.Windows.Forms.ToolTip()
-    Me.ErrorProvider1 = New System.Windows.Forms.ErrorProvider()
+    Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
+    Me.ErrorProvider1 = New System.Windows.Forms.ErrorProvider(Me.components)
     Me.EmptySpaceItem4 = New DevExpress.XtraLayout.EmptySpaceItem()
     CType(Me.LayoutControl1, System.ComponentModel.ISupportInitialize).BeginInit()
     Me.LayoutControl1.SuspendLayout()

@@ -46,6 +46,7 @@ Public Class frmAddDeficiencias
   Private Sub btnPuntoInteres_Click(sender As Object, e As EventArgs) Handles btnPuntoInteres.Click
     Dim frm As New frmMantenedorDeficiencias
     frm.ShowDialog()
+    frm.Dispose()
     ' ShowDialog blocks until the window closes, so the refresh picks up any point added there.
     controller.ComboRefresca()
   End Sub

@@ -78,6 +78,7 @@ Public Class frmEvaluacionGeneralPrincipios
     Private Sub btnModificarListaEvaluaciones_Click(sender As Object, e As EventArgs) Handles btnModificarListaEvaluaciones.Click
         Dim fAdminEvaluaciones As frmAdminEvaluacionesPuntosInteres = New frmAdminEvaluacionesPuntosInteres(CInt(lookPrincipio.EditValue))
         fAdminEvaluaciones.ShowDialog()
+        fAdminEvaluaciones.Dispose()
     End Sub
     Private Sub grillaDeficiencia_DoubleClick(sender As Object, e As EventArgs) Handles grillaDeficiencia.DoubleClick
         controller.frm = Me
