@@ -110,7 +110,7 @@ Public Class EvaluacionComponentes
             funcionamientoExplicacionValue = value
         End Set
     End Property
-    Public Property nivelMadurez As Integer
+    Public Property numeroNivel As Integer
         Get
             Return numeroNivelValue
         End Get
@@ -375,14 +375,14 @@ Public Class EvaluacionComponentes
     End Sub
 
     ''' <summary>
-    ''' numeroNivel comes from nivelMadurez and is written as a quoted literal like the text
+    ''' numeroNivel is written as a quoted literal like the text
     ''' columns. Failures are reported only through the message box, and the method returns normally
     ''' either way.
     ''' </summary>
     Public Sub insertaEvaluarComponente()
         Try
             query = "INSERT INTO ComponenteEvaluado (idComponente,NivelMadurez,Explicacion,Presente,PresenteExplicacion,Funcionamiento,numeroNivel,FuncionamientoExplicacion) " + _
-                "VALUES (" & idComponente.ToString & " , '" & textoSql(madurezComponente) & "' , '" & textoSql(explicacionConclusion) & "' , '" & textoSql(presente) & "' , '" & textoSql(presenteExplicacion) & "' , '" & textoSql(funcionamiento) & "' ,'" & nivelMadurez & "' ,'" & textoSql(funcionamientoExplicacion) & "')"
+                "VALUES (" & idComponente.ToString & " , '" & textoSql(madurezComponente) & "' , '" & textoSql(explicacionConclusion) & "' , '" & textoSql(presente) & "' , '" & textoSql(presenteExplicacion) & "' , '" & textoSql(funcionamiento) & "' ,'" & numeroNivel & "' ,'" & textoSql(funcionamientoExplicacion) & "')"
             datos.conectar()
             datos.QueryAccess(query)
             MsgBox("Se ha registrado satisfactoriamente la evaluación del Componente", MsgBoxStyle.Information)
@@ -398,7 +398,7 @@ Public Class EvaluacionComponentes
     Public Sub actualizaEvaluacionComponente()
         Try
             query = "UPDATE ComponenteEvaluado " + _
-                  "SET NivelMadurez = '" & textoSql(madurezComponente) & "', Explicacion = '" & textoSql(explicacionConclusion) & "', Presente = '" & textoSql(presente) & "', PresenteExplicacion = '" & textoSql(presenteExplicacion) & "', funcionamiento = '" & textoSql(funcionamiento) & "', funcionamientoExplicacion = '" & textoSql(funcionamientoExplicacion) & "', numeroNivel = '" & nivelMadurez & "' " + _
+                  "SET NivelMadurez = '" & textoSql(madurezComponente) & "', Explicacion = '" & textoSql(explicacionConclusion) & "', Presente = '" & textoSql(presente) & "', PresenteExplicacion = '" & textoSql(presenteExplicacion) & "', funcionamiento = '" & textoSql(funcionamiento) & "', funcionamientoExplicacion = '" & textoSql(funcionamientoExplicacion) & "', numeroNivel = '" & numeroNivel & "' " + _
                   "WHERE idComponente = " & idComponente & ""
             datos.conectar()
             datos.QueryAccess(query)
@@ -465,9 +465,9 @@ Public Class EvaluacionComponentes
                 funcionamientoExplicacion = value("funcionamientoExplicacion")
             End If
             If value("numeroNivel") Is DBNull.Value Then
-                nivelMadurez = 1
+                numeroNivel = 1
             Else
-                nivelMadurez = value("numeroNivel")
+                numeroNivel = value("numeroNivel")
             End If
         Else
             mapeoSinDatos()
@@ -476,7 +476,7 @@ Public Class EvaluacionComponentes
 
 
     ''' <summary>
-    ''' Clears only the text fields. idComponente and nivelMadurez keep their current values.
+    ''' Clears only the text fields. idComponente and numeroNivel keep their current values.
     ''' </summary>
     Private Sub mapeoSinDatos()
         explicacionConclusion = ""
@@ -546,9 +546,9 @@ Public Class EvaluacionComponentes
                     compoentes.funcionamientoExplicacion = value("funcionamientoExplicacion")
                 End If
                 If value("numeroNivel") Is DBNull.Value Then
-                    compoentes.nivelMadurez = 1
+                    compoentes.numeroNivel = 1
                 Else
-                    compoentes.nivelMadurez = value("numeroNivel")
+                    compoentes.numeroNivel = value("numeroNivel")
                 End If
                 ListaCompletaComponentes.Add(compoentes)
             Next
@@ -564,7 +564,7 @@ Public Class EvaluacionComponentes
     Public Function copiaComponente() As Boolean
         Try
             query = "INSERT INTO ComponenteEvaluado (idComponente,NivelMadurez,Explicacion,Presente,PresenteExplicacion,Funcionamiento,numeroNivel,FuncionamientoExplicacion) " + _
-                "VALUES (" & idComponente.ToString & " , '" & textoSql(madurezComponente) & "' , '" & textoSql(explicacionConclusion) & "' , '" & textoSql(presente) & "' , '" & textoSql(presenteExplicacion) & "' , '" & textoSql(funcionamiento) & "' ,'" & nivelMadurez & "' ,'" & textoSql(funcionamientoExplicacion) & "')"
+                "VALUES (" & idComponente.ToString & " , '" & textoSql(madurezComponente) & "' , '" & textoSql(explicacionConclusion) & "' , '" & textoSql(presente) & "' , '" & textoSql(presenteExplicacion) & "' , '" & textoSql(funcionamiento) & "' ,'" & numeroNivel & "' ,'" & textoSql(funcionamientoExplicacion) & "')"
             ' Must run before QueryAccess, since the insert goes to whichever database was
             ' connected last.
             datos.conectarBaseTemp()

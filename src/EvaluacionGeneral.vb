@@ -184,9 +184,9 @@ Public Class EvaluacionGeneral
                     If ROW("numeroNivel") Is DBNull.Value Then
                         ' A NULL level defaults to 1, matching the default in
                         ' mapeoSINComponentesEvalua.
-                        .nivelMadurez = 1
+                        .numeroNivel = 1
                     Else
-                        .nivelMadurez = ROW("numeroNivel")
+                        .numeroNivel = ROW("numeroNivel")
                     End If
                 End With
 
@@ -210,7 +210,7 @@ Public Class EvaluacionGeneral
                 .presente = "Sin Evaluar"
                 .funcionamiento = "Sin Evaluar"
                 .explicacionConclusion = "Sin Evaluar"
-                .nivelMadurez = 1
+                .numeroNivel = 1
             End With
 
             evaluaComponentes.Add(ComponentesEvaluados)

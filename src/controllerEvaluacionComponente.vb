@@ -101,7 +101,7 @@ Public Class controllerEvaluacionComponente
                     ' stored text must match the combo's items.
                     .presente = frm.cbPresente.SelectedItem
                     .funcionamiento = frm.cbFuncion.SelectedItem
-                    .nivelMadurez = madurez
+                    .numeroNivel = madurez
                 End With
                 componente.insertaEvaluarComponente()
             End With
@@ -119,7 +119,7 @@ Public Class controllerEvaluacionComponente
             componente.funcionamientoExplicacion = frm.txtExplicacionFuncionamiento.Text
             componente.presente = frm.cbPresente.SelectedItem
             componente.funcionamiento = frm.cbFuncion.SelectedItem
-            componente.nivelMadurez = madurezToNumero(frm.txtMadurez.Text)
+            componente.numeroNivel = madurezToNumero(frm.txtMadurez.Text)
             componente.actualizaEvaluacionComponente()
             ' Reloads so the form shows what was stored.
             Me.cargarEvaluacion()
