@@ -223,15 +223,15 @@ Public Class ControllerPrincipiosParametrizado
     End Sub
 
     Public Sub calcularEvaluacion()
-        Dim pres As String = frm.cmbPresente.SelectedItem
-        Dim bool As String = frm.cmbFuncionamiento.SelectedItem
-        ' bool holds the functioning answer. NO together with NO gives INEXISTENTE. Any answer
-        ' other than BAJO, MEDIO or ALTO, including none, also falls to INEXISTENTE.
-        If pres = "NO" And bool = "NO" Then
+        Dim presenciaCmb As String = frm.cmbPresente.SelectedItem
+        Dim funcionCmb As String = frm.cmbFuncionamiento.SelectedItem
+        ' NO together with NO gives INEXISTENTE. Any answer other than BAJO, MEDIO or ALTO,
+        ' including none, also falls to INEXISTENTE.
+        If presenciaCmb = "NO" And funcionCmb = "NO" Then
             frm.txtMadurez.Text = "INEXISTENTE"
             GLOBALES.colorNivelesTextEdit(frm.txtMadurez)
         Else
-            Select Case bool
+            Select Case funcionCmb
                 Case "BAJO"
                     frm.txtMadurez.Text = "INICIAL"
                     GLOBALES.colorNivelesTextEdit(frm.txtMadurez)
@@ -267,14 +267,14 @@ Public Class ControllerPrincipiosParametrizado
             Dim present As String = .cmbPresente.SelectedItem
             Dim funcionamientoP As String = .cmbFuncionamiento.SelectedItem
             'nuevo?
-            Dim bool As Boolean = False
+            Dim existeEvaluacion As Boolean = False
             ' The lookup uses idPrincipioActual from the last load, while the saved id comes
             ' from the current lookup value. A record counts as existing only when its stored
             ' maturity is non-empty. Otherwise the insert path runs.
             Dim ep As New EvaluacionPrincipios(idPrincipioActual)
             If Not ep.nivelMadurezPrincipio = "" Then
 
-                bool = True
+                existeEvaluacion = True
             End If
             With ep
                 .idcomponente = idComponente
@@ -287,7 +287,7 @@ Public Class ControllerPrincipiosParametrizado
                 .funcionamiento = funcionamientoP
             End With
 
-            If bool Then
+            If existeEvaluacion Then
                 'actualizar
                 ep.ActualizaEvaluacionPrincipio()
                 MsgBox("Se ha registrado correctamente la evaluación del Principio", MsgBoxStyle.Information)
@@ -364,55 +364,55 @@ Public Class ControllerPrincipiosParametrizado
     ''' error set or cleared.
     ''' </summary>
     Private Function validar() As Boolean
-        Dim bool As Boolean = True
+        Dim valido As Boolean = True
         With frm
             If .lookPrincipio.EditValue Is Nothing Then
                 .ErrorProvider1.SetError(.lookPrincipio, "Primero debe seleccionar Principio")
-                bool = False
+                valido = False
             Else
                 .ErrorProvider1.SetError(.lookPrincipio, Nothing)
                 ' Pending points are checked only when a principle is selected.
                 If Not EncontrarNivelesVacios() Then
                     .ErrorProvider1.SetError(.lblMensajePuntosSinEvaluar, "Debe Evaluar los 'Puntos de Interes'")
-                    bool = False
+                    valido = False
                 Else
                     .ErrorProvider1.SetError(.lblMensajePuntosSinEvaluar, Nothing)
                 End If
             End If
             If .cmbPresente.SelectedIndex = -1 Then
                 .ErrorProvider1.SetError(.cmbPresente, "Debe seleccionar una opcion en '¿Está presente el Principio?'")
-                bool = False
+                valido = False
             Else
                 .ErrorProvider1.SetError(.cmbPresente, Nothing)
             End If
             If .cmbFuncionamiento.SelectedIndex = -1 Then
                 .ErrorProvider1.SetError(.cmbFuncionamiento, "Debe seleccionar una opcion en '¿Está en funcionamiento el Principio?'")
-                bool = False
+                valido = False
             Else
                 .ErrorProvider1.SetError(.cmbFuncionamiento, Nothing)
             End If
             '<sec obligatorios>
             If .txtExplicacion.Text = "" Or .txtExplicacion.Text.Length = 0 Then
                 .ErrorProvider1.SetError(.txtExplicacion, "Por favor ingrese la explicación en el campo indicado")
-                bool = False
+                valido = False
             Else
                 .ErrorProvider1.SetError(.txtExplicacion, Nothing)
             End If
             If .txtExplicacionPresente.Text = "" Then
                 .ErrorProvider1.SetError(.txtExplicacionPresente, "Por favor ingrese la Explicación/Conclusión en el campo indicado")
-                bool = False
+                valido = False
             Else
                 .ErrorProvider1.SetError(.txtExplicacionPresente, Nothing)
             End If
 
             If .txtExplicacionFuncion.Text.Length = 0 Then
                 .ErrorProvider1.SetError(.txtExplicacionFuncion, "Por favor ingrese la Explicación/Conclusión en el campo indicado")
-                bool = False
+                valido = False
             Else
                 .ErrorProvider1.SetError(.txtExplicacionFuncion, Nothing)
             End If
         End With
-        Return bool
+        Return valido
     End Function
 
 End Class

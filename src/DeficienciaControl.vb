@@ -34,42 +34,42 @@ Public Class DeficienciaControl
     End Function
     Public Function EliminaDeficiencia(id As Integer) As DataSet
         Dim dt As New DataTable
-        Dim y As DataSet
+        Dim ds As DataSet
         query = "DELETE from DeficienciasControl where Id = " & id
         datos.conectar()
-        y = datos.QueryAccess(query)
-        Return y
+        ds = datos.QueryAccess(query)
+        Return ds
 
     End Function
     Public Function verComponente() As DataSet
-        Dim x As New DataSet
+        Dim ds As New DataSet
         query = "Select * from ver_Componente"
         datos.conectar()
-        x = datos.QueryAccess(query)
-        Return x
+        ds = datos.QueryAccess(query)
+        Return ds
     End Function
     Public Function verPrincipio() As DataSet
         query = "SELECT Principios.id, Principios.nombreCorto as Principio FROM Componentes INNER JOIN Principios ON Componentes.Id = Principios.idComponente Where Componentes.id = " & idComponente
 
-        Dim x As New DataSet
+        Dim ds As New DataSet
         datos.conectar()
-        x = datos.QueryAccess(query)
-        Return x
+        ds = datos.QueryAccess(query)
+        Return ds
     End Function
     Public Function verPuntoInteres() As DataSet
-        Dim x As New DataSet
+        Dim ds As New DataSet
         query = "SELECT PuntoInteres.id, PuntoInteres.nombreCorto as [Punto de Interés] FROM PuntoInteres INNER JOIN  Principios ON PuntoInteres.idPrincipio = Principios.Id Where Principios.id = " & idPrincipio
         datos.conectar()
-        x = datos.QueryAccess(query)
-        Return x
+        ds = datos.QueryAccess(query)
+        Return ds
     End Function
     Public Function verPuntoInteresCompleto() As DataSet
-        Dim x As New DataSet
+        Dim ds As New DataSet
         query = "SELECT puntoInteres.Id, puntoInteres.estado, PuntoInteres.nombreCorto as [Punto de Interés], PuntoInteres.descripcion as [Descripción] FROM PuntoInteres INNER JOIN  Principios ON PuntoInteres.idPrincipio = Principios.Id Where Principios.id = " & idPrincipio & " ORDER BY PuntoInteres.id"
         datos.conectar()
-        x = datos.QueryAccess(query)
+        ds = datos.QueryAccess(query)
 
-        Return x
+        Return ds
     End Function
     Public Function AgregarDeficiencia() As Boolean
 
@@ -107,32 +107,32 @@ Public Class DeficienciaControl
     End Function
 
     Public Function TraeComponentes() As DataSet
-        Dim dt As New DataSet
+        Dim ds As New DataSet
         query = "SELECT DISTINCT Componentes.Componente FROM DeficienciasControl INNER JOIN Componentes ON DeficienciasControl.idComponente = Componentes.id "
         datos.conectar()
-        dt = datos.QueryAccess(query)
-        Return dt
+        ds = datos.QueryAccess(query)
+        Return ds
     End Function
     Public Function TraePrincipios() As DataSet
-        Dim dt As New DataSet
+        Dim ds As New DataSet
         query = "SELECT DISTINCT Principios.nombreCorto AS Principio FROM DeficienciasControl INNER JOIN Principios ON DeficienciasControl.idPrincipio = Principios.id "
         datos.conectar()
-        dt = datos.QueryAccess(query)
-        Return dt
+        ds = datos.QueryAccess(query)
+        Return ds
     End Function
     Public Function TraePuntosInteres() As DataSet
-        Dim dt As New DataSet
+        Dim ds As New DataSet
         query = "SELECT DISTINCT PuntoInteres.nombreCorto AS [Punto de Interés]FROM DeficienciasControl INNER JOIN PuntoInteres ON DeficienciasControl.idPuntoInteres = PuntoInteres.id "
         datos.conectar()
-        dt = datos.QueryAccess(query)
-        Return dt
+        ds = datos.QueryAccess(query)
+        Return ds
     End Function
     Public Function TraeGravedad() As DataSet
-        Dim dt As New DataSet
+        Dim ds As New DataSet
         query = "SELECT DISTINCT DeficienciasControl.esGrave FROM DeficienciasControl "
         datos.conectar()
-        dt = datos.QueryAccess(query)
-        Return dt
+        ds = datos.QueryAccess(query)
+        Return ds
     End Function
 
 

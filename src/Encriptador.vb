@@ -29,10 +29,10 @@ Public Class encriptador
         End While
 
         strOutputEncrypt = strFileToEncrypt.Substring(lngPos + 1)
-        Dim pasth As String = strFileToEncrypt.Substring(0, lngPos + 1)
+        Dim ruta As String = strFileToEncrypt.Substring(0, lngPos + 1)
 
         strOutputEncrypt = strOutputEncrypt.Replace(".", "_")
-        strOutputEncrypt = pasth & strOutputEncrypt & extensionCrypt
+        strOutputEncrypt = ruta & strOutputEncrypt & extensionCrypt
     End Sub
 
     Private Shared Sub extensionDesencriptada(ByVal source As String)
@@ -45,9 +45,9 @@ Public Class encriptador
             i = lngPos + 1
         End While
         strOutputDecrypt = strFileToDecrypt.Substring(0, strFileToDecrypt.Length - 6)
-        Dim pasth As String = strFileToDecrypt.Substring(0, lngPos + 1)
+        Dim ruta As String = strFileToDecrypt.Substring(0, lngPos + 1)
         strOutputDecrypt = strOutputDecrypt.Substring(Math.Min(lngPos + 1, strOutputDecrypt.Length))
-        strOutputDecrypt = pasth & strOutputDecrypt.Replace("_", ".")
+        strOutputDecrypt = ruta & strOutputDecrypt.Replace("_", ".")
     End Sub
 
     Private Shared Function CreateKey(ByVal strPassword As String) As Byte()

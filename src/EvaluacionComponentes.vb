@@ -270,20 +270,20 @@ Public Class EvaluacionComponentes
     ''' </summary>
     Private Sub mapeoPrincipioEvaluado(ds As DataSet)
         If ds.Tables(0).Rows.Count > 0 Then
-            Dim value = ds.Tables(0)(0)
-            principioNombre = value("Nombre")
-            principioDescripcion = value("Descripción Principio")
-            If value("Está Presente") IsNot DBNull.Value Then
-                principioPresente = value("Está Presente")
+            Dim fila = ds.Tables(0)(0)
+            principioNombre = fila("Nombre")
+            principioDescripcion = fila("Descripción Principio")
+            If fila("Está Presente") IsNot DBNull.Value Then
+                principioPresente = fila("Está Presente")
             End If
-            If value("Funcionamiento") IsNot DBNull.Value Then
-                principioFuncionamiento = value("Funcionamiento")
+            If fila("Funcionamiento") IsNot DBNull.Value Then
+                principioFuncionamiento = fila("Funcionamiento")
             End If
-            If value("Nivel de Madurez Principio") IsNot DBNull.Value Then
-                principioNivelMadurez = value("Nivel de Madurez Principio")
+            If fila("Nivel de Madurez Principio") IsNot DBNull.Value Then
+                principioNivelMadurez = fila("Nivel de Madurez Principio")
             End If
-            If value("Explicación/Conclusión") IsNot DBNull.Value Then
-                principioExplicacion = value("Explicación/Conclusión")
+            If fila("Explicación/Conclusión") IsNot DBNull.Value Then
+                principioExplicacion = fila("Explicación/Conclusión")
             End If
 
         Else
@@ -342,20 +342,20 @@ Public Class EvaluacionComponentes
     ''' </summary>
     Private Sub mapeoDeficienciaPrincipio(ds As DataSet)
         If ds.Tables(0).Rows.Count > 0 Then
-            Dim value = ds.Tables(0)(0)
-            principioNombre = value("Principio")
-            deficienciaCorrelativo = value("N°")
-            If value("Descripción de deficiencias") IsNot DBNull.Value Then
-                deficienciaDescripcion = value("Descripción de deficiencias")
+            Dim fila = ds.Tables(0)(0)
+            principioNombre = fila("Principio")
+            deficienciaCorrelativo = fila("N°")
+            If fila("Descripción de deficiencias") IsNot DBNull.Value Then
+                deficienciaDescripcion = fila("Descripción de deficiencias")
             End If
-            If value("Es una Deficiencia Grave") IsNot DBNull.Value Then
-                deficienciaGrave = value("Es una Deficiencia Grave")
+            If fila("Es una Deficiencia Grave") IsNot DBNull.Value Then
+                deficienciaGrave = fila("Es una Deficiencia Grave")
             End If
-            If value("Comentarios/Controles compensatorios") IsNot DBNull.Value Then
-                deficienciaComentario = value("Comentarios/Controles compensatorios")
+            If fila("Comentarios/Controles compensatorios") IsNot DBNull.Value Then
+                deficienciaComentario = fila("Comentarios/Controles compensatorios")
             End If
-            If value("Deficiencias relacionada con otro principio") IsNot DBNull.Value Then
-                deficienciaRelacionada = value("Deficiencias relacionada con otro principio")
+            If fila("Deficiencias relacionada con otro principio") IsNot DBNull.Value Then
+                deficienciaRelacionada = fila("Deficiencias relacionada con otro principio")
             End If
 
         Else
@@ -432,42 +432,42 @@ Public Class EvaluacionComponentes
     ''' </summary>
     Private Sub mapeoDatos(ds As DataSet)
         If ds.Tables(0).Rows.Count > 0 Then
-            Dim value = ds.Tables(0)(0)
-            idComponente = value("idComponente")
-            If value("explicacion") Is DBNull.Value Then
+            Dim fila = ds.Tables(0)(0)
+            idComponente = fila("idComponente")
+            If fila("explicacion") Is DBNull.Value Then
                 explicacionConclusion = ""
             Else
-                explicacionConclusion = value("explicacion")
+                explicacionConclusion = fila("explicacion")
             End If
-            If value("nivelMadurez") Is DBNull.Value Then
+            If fila("nivelMadurez") Is DBNull.Value Then
                 madurezComponente = ""
             Else
-                madurezComponente = value("nivelMadurez")
+                madurezComponente = fila("nivelMadurez")
             End If
-            If value("presente") Is DBNull.Value Then
+            If fila("presente") Is DBNull.Value Then
                 presente = ""
             Else
-                presente = value("presente")
+                presente = fila("presente")
             End If
-            If value("presenteExplicacion") Is DBNull.Value Then
+            If fila("presenteExplicacion") Is DBNull.Value Then
                 presenteExplicacion = ""
             Else
-                presenteExplicacion = value("presenteExplicacion")
+                presenteExplicacion = fila("presenteExplicacion")
             End If
-            If value("funcionamiento") Is DBNull.Value Then
+            If fila("funcionamiento") Is DBNull.Value Then
                 funcionamiento = ""
             Else
-                funcionamiento = value("funcionamiento")
+                funcionamiento = fila("funcionamiento")
             End If
-            If value("funcionamientoExplicacion") Is DBNull.Value Then
+            If fila("funcionamientoExplicacion") Is DBNull.Value Then
                 funcionamientoExplicacion = ""
             Else
-                funcionamientoExplicacion = value("funcionamientoExplicacion")
+                funcionamientoExplicacion = fila("funcionamientoExplicacion")
             End If
-            If value("numeroNivel") Is DBNull.Value Then
+            If fila("numeroNivel") Is DBNull.Value Then
                 numeroNivel = 1
             Else
-                numeroNivel = value("numeroNivel")
+                numeroNivel = fila("numeroNivel")
             End If
         Else
             mapeoSinDatos()
@@ -509,48 +509,48 @@ Public Class EvaluacionComponentes
     Private Sub mapeoCompletoListaDatos(ds As DataSet)
         ListaCompletaComponentes = New List(Of EvaluacionComponentes)
         If ds.Tables(0).Rows.Count > 0 Then
-            For Each value In ds.Tables(0).Rows
+            For Each fila In ds.Tables(0).Rows
                 ' Each item is a separate EvaluacionComponentes with its own AccesoDatos. Calling
                 ' copiaComponente on an item uses that item's connection.
-                Dim compoentes As New EvaluacionComponentes
-                compoentes.idComponente = value("idComponente")
+                Dim componente As New EvaluacionComponentes
+                componente.idComponente = fila("idComponente")
 
-                If value("nivelMadurez") Is DBNull.Value Then
-                    compoentes.madurezComponente = ""
+                If fila("nivelMadurez") Is DBNull.Value Then
+                    componente.madurezComponente = ""
                 Else
-                    compoentes.madurezComponente = value("nivelMadurez")
+                    componente.madurezComponente = fila("nivelMadurez")
                 End If
-                If value("explicacion") Is DBNull.Value Then
-                    compoentes.explicacionConclusion = ""
+                If fila("explicacion") Is DBNull.Value Then
+                    componente.explicacionConclusion = ""
                 Else
-                    compoentes.explicacionConclusion = value("explicacion")
+                    componente.explicacionConclusion = fila("explicacion")
                 End If
-                If value("presente") Is DBNull.Value Then
-                    compoentes.presente = ""
+                If fila("presente") Is DBNull.Value Then
+                    componente.presente = ""
                 Else
-                    compoentes.presente = value("presente")
+                    componente.presente = fila("presente")
                 End If
-                If value("presenteExplicacion") Is DBNull.Value Then
-                    compoentes.presenteExplicacion = ""
+                If fila("presenteExplicacion") Is DBNull.Value Then
+                    componente.presenteExplicacion = ""
                 Else
-                    compoentes.presenteExplicacion = value("presenteExplicacion")
+                    componente.presenteExplicacion = fila("presenteExplicacion")
                 End If
-                If value("funcionamiento") Is DBNull.Value Then
-                    compoentes.funcionamiento = ""
+                If fila("funcionamiento") Is DBNull.Value Then
+                    componente.funcionamiento = ""
                 Else
-                    compoentes.funcionamiento = value("funcionamiento")
+                    componente.funcionamiento = fila("funcionamiento")
                 End If
-                If value("funcionamientoExplicacion") Is DBNull.Value Then
-                    compoentes.funcionamientoExplicacion = ""
+                If fila("funcionamientoExplicacion") Is DBNull.Value Then
+                    componente.funcionamientoExplicacion = ""
                 Else
-                    compoentes.funcionamientoExplicacion = value("funcionamientoExplicacion")
+                    componente.funcionamientoExplicacion = fila("funcionamientoExplicacion")
                 End If
-                If value("numeroNivel") Is DBNull.Value Then
-                    compoentes.numeroNivel = 1
+                If fila("numeroNivel") Is DBNull.Value Then
+                    componente.numeroNivel = 1
                 Else
-                    compoentes.numeroNivel = value("numeroNivel")
+                    componente.numeroNivel = fila("numeroNivel")
                 End If
-                ListaCompletaComponentes.Add(compoentes)
+                ListaCompletaComponentes.Add(componente)
             Next
         End If
 

@@ -61,8 +61,8 @@ Public Class Institucion
         ' Ministry names are in column 1, rows 2 to 26, which gives 25 entries.
         For i = 2 To 26
             ministerio = New Ministerio
-            Dim OrangeMinisterio As Excel.Range = oSheet.Cells(i, 1)
-            ministerio.nombreMinisterio = OrangeMinisterio.Value
+            Dim oRangeMinisterio As Excel.Range = oSheet.Cells(i, 1)
+            ministerio.nombreMinisterio = oRangeMinisterio.Value
             listaMinisterios.Add(ministerio)
         Next
         Return listaMinisterios
@@ -79,8 +79,8 @@ Public Class Institucion
             ' Ministry headers are in row 1, columns 1 to 27, and services are below them in rows
             ' 2 to 49. Any exception returns Nothing rather than an empty list.
             For numCol = 1 To 27
-                Dim OrangeMinisterio As Excel.Range = oSheet.Cells(1, numCol)
-                If Trim(nomMinisterio) = Trim(OrangeMinisterio.Value) Then
+                Dim oRangeMinisterio As Excel.Range = oSheet.Cells(1, numCol)
+                If Trim(nomMinisterio) = Trim(oRangeMinisterio.Value) Then
                     columnaMin = numCol
                     Exit For
                 End If
@@ -88,13 +88,13 @@ Public Class Institucion
 
             listaServicios = New List(Of Servicio)
             For i = 2 To 49
-                Dim Orange As Excel.Range = oSheet.Cells(i, columnaMin)
+                Dim oRange As Excel.Range = oSheet.Cells(i, columnaMin)
                 ' The first empty cell ends the list.
-                If (Orange.Value Is Nothing) Then
+                If (oRange.Value Is Nothing) Then
                     Return listaServicios
                 End If
                 servicio = New Servicio
-                servicio.nombreServicio = Orange.Value
+                servicio.nombreServicio = oRange.Value
                 listaServicios.Add(servicio)
             Next
             Return listaServicios
@@ -114,8 +114,8 @@ Public Class Institucion
             Dim columnaServicio As Integer = 0
             ' Service headers are in row 58, columns 1 to 79. Subservices are in rows 59 to 149.
             For numCol = 1 To 79
-                Dim OrangeMinisterio As Excel.Range = oSheet.Cells(58, numCol)
-                If Trim(nomServicio) = Trim(OrangeMinisterio.Value) Then
+                Dim oRangeServicio As Excel.Range = oSheet.Cells(58, numCol)
+                If Trim(nomServicio) = Trim(oRangeServicio.Value) Then
                     columnaServicio = numCol
                     Exit For
                 End If
@@ -124,8 +124,8 @@ Public Class Institucion
             ' This second pass compares with hyphens turned into spaces, and a match here
             ' overrides the first pass. For example, header "A-B" matches "A B".
             For numCol = 1 To 79
-                Dim OrangeMinisterio As Excel.Range = oSheet.Cells(58, numCol)
-                If (Trim(nomServicio) = Trim(Replace(OrangeMinisterio.Value, "-", " "))) Then
+                Dim oRangeServicio As Excel.Range = oSheet.Cells(58, numCol)
+                If (Trim(nomServicio) = Trim(Replace(oRangeServicio.Value, "-", " "))) Then
                     columnaServicio = numCol
                     Exit For
                 End If
@@ -135,12 +135,12 @@ Public Class Institucion
             ' When no header matches, the method ends by returning Nothing.
             If (columnaServicio > 0) Then
                 For i = 59 To 149
-                    Dim Orange As Excel.Range = oSheet.Cells(i, columnaServicio)
-                    If (Orange.Value Is Nothing) Then
+                    Dim oRange As Excel.Range = oSheet.Cells(i, columnaServicio)
+                    If (oRange.Value Is Nothing) Then
                         Return listaSubservicios
                     End If
                     subservicio = New SubServicio
-                    subservicio.nombreSubservicio = Orange.Value
+                    subservicio.nombreSubservicio = oRange.Value
                     listaSubservicios.Add(subservicio)
                 Next
                 Return listaSubservicios

@@ -5,11 +5,11 @@
 Public Class controllerAgregarPuntoInteres
 
     Public frm As frmMantenedorDeficiencias
-    Dim mode As New DeficienciaControl
+    Dim consulta As New DeficienciaControl
     Dim punto As New PuntoInteres
 
     Public Sub ComboComponente()
-        Dim ds As DataSet = mode.verComponente()
+        Dim ds As DataSet = consulta.verComponente()
         Try
             With frm.lookComponente
                 .Properties.DataSource = ds.Tables(0)
@@ -27,8 +27,8 @@ Public Class controllerAgregarPuntoInteres
         ' With no component chosen, EditValue is Nothing and converts to 0.
         Dim id As Integer = frm.lookComponente.EditValue
 
-        mode.idComponente = id
-        Dim ds As DataSet = mode.verPrincipio()
+        consulta.idComponente = id
+        Dim ds As DataSet = consulta.verPrincipio()
         With frm.lookPrincipio
             .Enabled = True
             .Properties.DataSource = ds.Tables(0)
@@ -40,8 +40,8 @@ Public Class controllerAgregarPuntoInteres
     End Sub
     Public Sub GrillaPuntosInteres()
         Dim id As Integer = frm.lookPrincipio.EditValue
-        mode.idPrincipio = id
-        Dim ds As DataSet = mode.verPuntoInteresCompleto
+        consulta.idPrincipio = id
+        Dim ds As DataSet = consulta.verPuntoInteresCompleto
         With frm.GridControl1
             .DataSource = ds.Tables(0)
         End With

@@ -225,19 +225,19 @@ Public Class controllerEvaluacionComponente
     ''' -1 for none, gives INEXISTENTE.
     ''' </summary>
     Public Sub calcularEvaluacion()
-        Dim present As Integer = frm.cbPresente.SelectedIndex
-        Dim function1 As Integer = frm.cbFuncion.SelectedIndex
+        Dim presencia As Integer = frm.cbPresente.SelectedIndex
+        Dim funcionamiento As Integer = frm.cbFuncion.SelectedIndex
 
-        If present = 0 And function1 = 0 Then
+        If presencia = 0 And funcionamiento = 0 Then
             frm.txtMadurez.Text = "INEXISTENTE"
             colorNivelesTextEdit(frm.txtMadurez)
-        ElseIf present = 0 And function1 = 1 Then
+        ElseIf presencia = 0 And funcionamiento = 1 Then
             frm.txtMadurez.Text = "INICIAL"
             colorNivelesTextEdit(frm.txtMadurez)
-        ElseIf present = 0 And function1 = 2 Then
+        ElseIf presencia = 0 And funcionamiento = 2 Then
             frm.txtMadurez.Text = "INTERMEDIO"
             colorNivelesTextEdit(frm.txtMadurez)
-        ElseIf present = 0 And function1 = 3 Then
+        ElseIf presencia = 0 And funcionamiento = 3 Then
             frm.txtMadurez.Text = "AVANZADO"
             colorNivelesTextEdit(frm.txtMadurez)
         Else
@@ -267,7 +267,7 @@ Public Class controllerEvaluacionComponente
         Dim hay_principios_INEXISTENTE As Integer = 0
         Dim DatoPrueba
         Dim ValorDePrueba As String
-        Dim NumeroEvaluar As String
+        Dim madurezSugerida As String
 
         ' Any exception is swallowed, leaving the warning area as it was.
         Try
@@ -297,40 +297,40 @@ Public Class controllerEvaluacionComponente
                 End With
             Next
 
-            NumeroEvaluar = ""
+            madurezSugerida = ""
             ' Any INEXISTENTE principle caps the suggestion. Totals of 5, 3, 1, 0 or above 5 leave
-            ' NumeroEvaluar empty, which maps to 5 and so never warns.
+            ' madurezSugerida empty, which maps to 5 and so never warns.
             If hay_principios_INEXISTENTE <> 0 Then
-                NumeroEvaluar = "INEXISTENTE"
+                madurezSugerida = "INEXISTENTE"
             ElseIf (hay_principios_INICIALES + hay_principios_INTERMEDIOS + hay_principios_AVANZADOS) = 5 Then
             ElseIf (hay_principios_INICIALES + hay_principios_INTERMEDIOS + hay_principios_AVANZADOS) = 4 Then
                 ' With four principles: three or more INICIAL gives INICIAL, else any AVANZADO
                 ' gives AVANZADO. For example, 2 INICIAL, 1 INTERMEDIO and 1 AVANZADO suggest
                 ' AVANZADO.
                 If hay_principios_INICIALES >= 3 Then
-                    NumeroEvaluar = "INICIAL"
+                    madurezSugerida = "INICIAL"
                 Else
                     If hay_principios_AVANZADOS > 0 Then
-                        NumeroEvaluar = "AVANZADO"
+                        madurezSugerida = "AVANZADO"
                     Else
-                        NumeroEvaluar = "INTERMEDIO"
+                        madurezSugerida = "INTERMEDIO"
                     End If
                 End If
             ElseIf (hay_principios_INICIALES + hay_principios_INTERMEDIOS + hay_principios_AVANZADOS) = 3 Then
             ElseIf (hay_principios_INICIALES + hay_principios_INTERMEDIOS + hay_principios_AVANZADOS) = 2 Then
                 ' With two principles, the highest level present is suggested.
                 If hay_principios_AVANZADOS >= 1 Then
-                    NumeroEvaluar = "AVANZADO"
+                    madurezSugerida = "AVANZADO"
                 Else
                     If hay_principios_INTERMEDIOS >= 1 Then
-                        NumeroEvaluar = "INTERMEDIO"
+                        madurezSugerida = "INTERMEDIO"
                     Else
-                        NumeroEvaluar = "INICIAL"
+                        madurezSugerida = "INICIAL"
                     End If
                 End If
             End If
 
-            Dim niv_sugerido As Integer = madurezToNumero(NumeroEvaluar)
+            Dim niv_sugerido As Integer = madurezToNumero(madurezSugerida)
             Dim string_madurez As String = frm.txtMadurez.Text
             Dim niv_seleccionado As Integer = madurezToNumero(string_madurez)
 
@@ -338,7 +338,7 @@ Public Class controllerEvaluacionComponente
             ' (2) with selected INTERMEDIO (3) shows the warning.
             If niv_seleccionado > niv_sugerido And niv_sugerido < 4 Then
                 frm.LayoutControlItem16.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Always
-                frm.lblMensajeCriterioUsuario1.Text = "En base a los antecedentes que sustentan la evaluación realizada el nivel de madurez del Componente no deberia ser mayor a " & NumeroEvaluar
+                frm.lblMensajeCriterioUsuario1.Text = "En base a los antecedentes que sustentan la evaluación realizada el nivel de madurez del Componente no deberia ser mayor a " & madurezSugerida
                 frm.lblMensajeCriterioUsuario2.Text = "En caso que en base a su criterio profesional corresponda a ese nivel de madurez,  debe justificarlo adecuadamente en el campo Explicación/Conclusión."
             Else
                 frm.LayoutControlItem16.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never

@@ -1,7 +1,7 @@
 Public Class controllerFrmAgregarDeficiencia
 
     Public frm As frmAddDeficiencias
-    Private mode As New DeficienciaControl
+    Private consulta As New DeficienciaControl
     Dim dato As New AccesoDatos
 
     Public Sub guardarNuevaDeficiencia()
@@ -123,7 +123,7 @@ Public Class controllerFrmAgregarDeficiencia
     Public Sub ComboComponente()
 
 
-        Dim conjunto As DataSet = mode.verComponente()
+        Dim conjunto As DataSet = consulta.verComponente()
 
         Try
 
@@ -145,8 +145,8 @@ Public Class controllerFrmAgregarDeficiencia
 
         Dim conjunto As DataSet
         Dim idComponente As Integer = frm.lookComponente.EditValue
-        mode.idComponente = idComponente
-        conjunto = mode.verPrincipio
+        consulta.idComponente = idComponente
+        conjunto = consulta.verPrincipio
 
         With frm.lookPrincipio
             .Enabled = True
@@ -165,8 +165,8 @@ Public Class controllerFrmAgregarDeficiencia
     Public Sub ComboPuntoInteres()
         Dim conjunto As DataSet
         Dim idPrincipio As String = frm.lookPrincipio.EditValue
-        mode.idPrincipio = idPrincipio
-        conjunto = mode.verPuntoInteres
+        consulta.idPrincipio = idPrincipio
+        conjunto = consulta.verPuntoInteres
 
         With frm.lookInteres
             .Properties.DataSource = conjunto.Tables(0)
@@ -186,17 +186,17 @@ Public Class controllerFrmAgregarDeficiencia
     End Sub
 
     Private Sub correlativo()
-        mode.correlativo = dato.numeromaximo + 1
-        frm.txtDeficiencia.Text = mode.correlativo
+        consulta.correlativo = dato.numeromaximo + 1
+        frm.txtDeficiencia.Text = consulta.correlativo
 
     End Sub
 
     Public Sub registrarPuntoParaEvaluacion()
         Dim idPunto = Me.frm.lookInteres.EditValue
         Dim punto As PuntoInteres = New PuntoInteres(idPunto)
-        Dim ds_count_deficiencias = punto.countDeficiencias()
+        Dim cantidadDeficiencias = punto.countDeficiencias()
 
-        If ds_count_deficiencias = 1 Then
+        If cantidadDeficiencias = 1 Then
             punto.registrarPuntoInteresEnEvaluacion()
         End If
 

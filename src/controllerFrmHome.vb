@@ -72,7 +72,7 @@ Public Class controllerFrmHome
     ''' </summary>
     Public Sub activarBotonesComponentes(Optional ByVal idComponente = 0)
 
-        Dim booleano As Boolean
+        Dim todosEvaluados As Boolean
 
         If idComponente = 0 Then
             ' setea todos los botones
@@ -85,19 +85,19 @@ Public Class controllerFrmHome
         Else
 
             ' setea el boton recibido
-            booleano = Componente.tieneTodosLosPrincipiosEvaluados(idComponente)
+            todosEvaluados = Componente.tieneTodosLosPrincipiosEvaluados(idComponente)
 
             Select Case idComponente
                 Case 1
-                    frm.btncompo1.Enabled = booleano
+                    frm.btncompo1.Enabled = todosEvaluados
                 Case 2
-                    frm.btncompo2.Enabled = booleano
+                    frm.btncompo2.Enabled = todosEvaluados
                 Case 3
-                    frm.btncompo3.Enabled = booleano
+                    frm.btncompo3.Enabled = todosEvaluados
                 Case 4
-                    frm.btncompo4.Enabled = booleano
+                    frm.btncompo4.Enabled = todosEvaluados
                 Case 5
-                    frm.btncompo5.Enabled = booleano
+                    frm.btncompo5.Enabled = todosEvaluados
             End Select
 
         End If

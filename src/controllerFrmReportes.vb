@@ -37,8 +37,8 @@ Public Class controllerFrmReportes
     Public Sub generarReporteExcelCompleto(worker As System.ComponentModel.BackgroundWorker,
                                           e As System.ComponentModel.DoWorkEventArgs, nombreArchivoDestino As String)
 
-        Dim reportes211 As New Reportes(Reportes.TIPO_REPORTE.Completo)
-        If reportes211.generarReporte(worker, nombreArchivoDestino) Then
+        Dim reporte As New Reportes(Reportes.TIPO_REPORTE.Completo)
+        If reporte.generarReporte(worker, nombreArchivoDestino) Then
             MsgBox("El reporte fue generado correctamente", MsgBoxStyle.Information)
         Else
             MsgBox("No fué posible generar el reporte. Vuelva a intentarlo.", MsgBoxStyle.Critical)

@@ -88,19 +88,19 @@ Public Class frmEvaluacionGeneralComponentes
         Randomize()
         ' Rnd() is in [0, 1), so 4 * Rnd() + 1 is in [1, 5) and Int gives 1 to 4, one case per
         ' cbFuncion item. For example, Rnd() = 0.62 gives 3.48, then 3, which is "Medio".
-        Dim mdq As Integer = Int(4 * Rnd() + 1)
-        Dim mdqRandom As String = ""
-        Select Case mdq
+        Dim indiceFuncion As Integer = Int(4 * Rnd() + 1)
+        Dim funcionAleatoria As String = ""
+        Select Case indiceFuncion
             Case 1
-                mdqRandom = "NO"
+                funcionAleatoria = "NO"
             Case 2
-                mdqRandom = "Bajo"
+                funcionAleatoria = "Bajo"
             Case 3
-                mdqRandom = "Medio"
+                funcionAleatoria = "Medio"
             Case 4
-                mdqRandom = "Alto"
+                funcionAleatoria = "Alto"
         End Select
-        cbFuncion.SelectedItem = mdqRandom
+        cbFuncion.SelectedItem = funcionAleatoria
         controller.guardarEdicion()
     End Sub
 

@@ -1,39 +1,39 @@
 Public Class frmMantenedorDeficiencias
-    Dim contro As New controllerAgregarPuntoInteres
+    Dim controller As New controllerAgregarPuntoInteres
     Private Sub frmMantenedor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Assigned before any other controller call made here.
-        contro.frm = Me
-        contro.ComboComponente()
-        contro.bloquearAgregar()
+        controller.frm = Me
+        controller.ComboComponente()
+        controller.bloquearAgregar()
         ' Delete starts disabled; it is re-evaluated only when either text box changes.
         btnEliminar.Enabled = False
     End Sub
 
     Private Sub lookComponente_EditValueChanged(sender As Object, e As EventArgs) Handles lookComponente.EditValueChanged
-        contro.ComboPrincipio()
+        controller.ComboPrincipio()
     End Sub
 
     Private Sub lookPrincipio_EditValueChanged(sender As Object, e As EventArgs) Handles lookPrincipio.EditValueChanged
-        contro.GrillaPuntosInteres()
+        controller.GrillaPuntosInteres()
     End Sub
 
     Private Sub btnAgregar_Click(sender As Object, e As EventArgs) Handles btnAgregar.Click
-        contro.AgregarPuntoInterés()
+        controller.AgregarPuntoInterés()
         ' Reloads the grid after the add so the list reflects it.
-        contro.GrillaPuntosInteres()
+        controller.GrillaPuntosInteres()
     End Sub
 
     ''' <summary>
     ''' Both text boxes run the same two checks, so button state follows an edit to either one.
     ''' </summary>
     Private Sub txtPunto_EditValueChanged(sender As Object, e As EventArgs) Handles txtPunto.EditValueChanged
-        contro.bloquearAgregar()
-        contro.bloquearEliminar()
+        controller.bloquearAgregar()
+        controller.bloquearEliminar()
     End Sub
 
     Private Sub txtDescripcion_EditValueChanged(sender As Object, e As EventArgs) Handles txtDescripcion.EditValueChanged
-        contro.bloquearAgregar()
-        contro.bloquearEliminar()
+        controller.bloquearAgregar()
+        controller.bloquearEliminar()
     End Sub
 
     Private Sub btnCerrar_Click(sender As Object, e As EventArgs) Handles btnCerrar.Click
@@ -41,7 +41,7 @@ Public Class frmMantenedorDeficiencias
     End Sub
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles btnEliminar.Click
-        contro.EliminarPuntoInteres()
+        controller.EliminarPuntoInteres()
     End Sub
 
     Private Sub GridControl1_Click(sender As Object, e As EventArgs) Handles GridControl1.Click
