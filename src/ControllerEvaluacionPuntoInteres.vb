@@ -93,7 +93,6 @@ Public Class ControllerEvaluacionPuntoInteres
 
         ' Checks run in form order and stop at the first missing field, so each attempt shows one
         ' message.
-        Dim dts As New DataSet
 
         If frm.cmbPresente.SelectedItem Is Nothing Then
             MsgBox("Debe seleccionar una opción en '¿Está presente el Punto de Interés?' antes de guardar la evaluación")
@@ -126,7 +125,7 @@ Public Class ControllerEvaluacionPuntoInteres
 
 
         Try
-            dts = evaluacionPuntoActual.guardar
+            evaluacionPuntoActual.guardar()
             MsgBox("Los datos fueron guardados correctamente", MsgBoxStyle.Information)
             ' The form closes only when guardar returns without throwing. On error it stays open
             ' with the entered data.

@@ -39,10 +39,8 @@ Public Class CopiaBase
             Dim criterio As DeficienciaControl
             criterio = New DeficienciaControl()
             criterio.seleccionaListaCompletaDeficiencias()
-            Dim deficiencia As DeficienciaControl
             If criterio.listaCompletaDeficiencias.Count > 0 Then
-                For Each def As DeficienciaControl In criterio.listaCompletaDeficiencias
-                    deficiencia = def
+                For Each deficiencia As DeficienciaControl In criterio.listaCompletaDeficiencias
                     If Not deficiencia.copiaDeficiencia() Then copiaCompleta = False
                 Next
             End If
@@ -57,10 +55,8 @@ Public Class CopiaBase
             Dim evaluacionComponente As EvaluacionComponentes
             evaluacionComponente = New EvaluacionComponentes()
             evaluacionComponente.seleccionaListaCompletaComponente()
-            Dim componente As EvaluacionComponentes
             If evaluacionComponente.ListaCompletaComponentes.Count > 0 Then
-                For Each comp As EvaluacionComponentes In evaluacionComponente.ListaCompletaComponentes
-                    componente = comp
+                For Each componente As EvaluacionComponentes In evaluacionComponente.ListaCompletaComponentes
                     If Not componente.copiaComponente() Then copiaCompleta = False
                 Next
             End If
@@ -92,11 +88,8 @@ Public Class CopiaBase
             evalPrincipio = New EvaluacionPrincipios
             evalPrincipio.seleccionarListaCompletaPrincipios()
 
-            Dim principio As EvaluacionPrincipios
-
             If evalPrincipio.listaCompletaPrincipios.Count > 0 Then
-                For Each prin As EvaluacionPrincipios In evalPrincipio.listaCompletaPrincipios
-                    principio = prin
+                For Each principio As EvaluacionPrincipios In evalPrincipio.listaCompletaPrincipios
                     If Not principio.copiarPrincipio() Then copiaCompleta = False
                 Next
             End If
@@ -112,10 +105,8 @@ Public Class CopiaBase
             Dim evalPunto As EvaluacionPuntoInteres
             evalPunto = New EvaluacionPuntoInteres()
             evalPunto.seleccionaListaCompletaEvaluaciones()
-            Dim punto As EvaluacionPuntoInteres
             If evalPunto.listaCompletaEvaluaciones.Count > 0 Then
-                For Each puntoInteres As EvaluacionPuntoInteres In evalPunto.listaCompletaEvaluaciones
-                    punto = puntoInteres
+                For Each punto As EvaluacionPuntoInteres In evalPunto.listaCompletaEvaluaciones
                     punto.copiarPunto()
                 Next
             End If

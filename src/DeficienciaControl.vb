@@ -33,7 +33,6 @@ Public Class DeficienciaControl
         Return result
     End Function
     Public Function EliminaDeficiencia(id As Integer) As DataSet
-        Dim dt As New DataTable
         Dim ds As DataSet
         query = "DELETE from DeficienciasControl where Id = " & id
         datos.conectar()

@@ -110,17 +110,17 @@ Public Class encriptador
 
             Select Case Direction
                 Case CryptoAction.Encriptar
-                    csCryptoStream = New CryptoStream(CType(fsOutput, System.IO.Stream), cspRijndaelProvider.CreateEncryptor(bytKey, bytIV), CryptoStreamMode.Write)
+                    csCryptoStream = New CryptoStream(fsOutput, cspRijndaelProvider.CreateEncryptor(bytKey, bytIV), CryptoStreamMode.Write)
                 Case CryptoAction.Desencriptar
-                    csCryptoStream = New CryptoStream(CType(fsOutput, System.IO.Stream), cspRijndaelProvider.CreateDecryptor(bytKey, bytIV), CryptoStreamMode.Write)
+                    csCryptoStream = New CryptoStream(fsOutput, cspRijndaelProvider.CreateDecryptor(bytKey, bytIV), CryptoStreamMode.Write)
                 Case Else
-                    csCryptoStream = New CryptoStream(CType(fsOutput, System.IO.Stream), cspRijndaelProvider.CreateDecryptor(bytKey, bytIV), CryptoStreamMode.Write)
+                    csCryptoStream = New CryptoStream(fsOutput, cspRijndaelProvider.CreateDecryptor(bytKey, bytIV), CryptoStreamMode.Write)
             End Select
 
             While lngBytesProcessed < lngFileLength
                 intBytesInCurrentBlock = fsInput.Read(bytBuffer, 0, 4096)
                 csCryptoStream.Write(bytBuffer, 0, intBytesInCurrentBlock)
-                lngBytesProcessed = lngBytesProcessed + CType(intBytesInCurrentBlock, Long)
+                lngBytesProcessed = lngBytesProcessed + intBytesInCurrentBlock
             End While
 
             csCryptoStream.Close()

@@ -107,12 +107,11 @@ Public Class EvaluacionPuntoInteres
     ''' </summary>
     Public Function eliminar() As Boolean
         Try
-            Dim ds As New DataSet
             Dim conex As New AccesoDatos
             Dim sSql As String
             sSql = " DELETE FROM EvaluacionPuntoInteres WHERE Id = " & Me.id
             conex.conectar()
-            ds = conex.QueryAccess(sSql)
+            conex.QueryAccess(sSql)
             Return True
         Catch ex As Exception
             Return False
@@ -195,7 +194,6 @@ Public Class EvaluacionPuntoInteres
     ''' Copying the same object twice gives two rows.
     ''' </summary>
     Public Sub copiarPunto()
-        Dim ds As New DataSet
         Dim conex As New AccesoDatos
         Dim sSql As String
 
@@ -205,7 +203,7 @@ Public Class EvaluacionPuntoInteres
         escapar(Me.funcionamiento) & "', '" & escapar(Me.resumenControles) & "', '" & escapar(Me.referencias) & "')"
 
         conex.conectarBaseTemp()
-        ds = conex.QueryAccess(sSql)
+        conex.QueryAccess(sSql)
 
     End Sub
 

@@ -252,8 +252,8 @@ Public Class controllerEvaluacionGeneral
     Public Sub calcularEvaluacion()
         ' Only index 0 of cbFunciona, paired with index 0–3 of cbFuncionamiento, yields the four
         ' levels in order. Any other pairing, including no selection (-1), gives INEXISTENTE.
-        Dim funcionaNumero As Integer = CInt(frm.cbFunciona.SelectedIndex)
-        Dim funcionamientoNumero As Integer = CInt(frm.cbFuncionamiento.SelectedIndex)
+        Dim funcionaNumero As Integer = frm.cbFunciona.SelectedIndex
+        Dim funcionamientoNumero As Integer = frm.cbFuncionamiento.SelectedIndex
 
         If funcionaNumero = 0 And funcionamientoNumero = 0 Then
             frm.txtMadurez.Text = "INEXISTENTE"

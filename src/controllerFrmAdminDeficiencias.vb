@@ -29,13 +29,11 @@ Public Class controllerFrmAdminDeficiencias
     Public Sub EliminarDeficiencia()
         Dim resultado As MsgBoxResult
         Dim estilo = MsgBoxStyle.YesNo + MsgBoxStyle.Information
-        Dim Ds As DataSet
         Dim id As Object = frm.GridView1.GetFocusedRowCellValue("Id")
-        Dim Nu As Object = frm.GridView1.GetFocusedRowCellValue("N°")
 
         resultado = MsgBox("¿Confirma que desea eliminar la deficiencia seleccionada? Una vez eliminada los Nª correlativos seran asignados nuevamente", estilo, "Atención")
         If resultado = MsgBoxResult.Yes Then
-            Ds = consulta.EliminaDeficiencia(id)
+            consulta.EliminaDeficiencia(id)
             LlenaGrillaDeficiencia()
             recorerCorrelativos()
             LlenaGrillaDeficiencia()

@@ -9,7 +9,6 @@ Public Class frmAddDeficiencias
     ' Typing is blocked, so the value can only be one of the two listed items.
     cbDeficiencia.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
     LayoutControlItem1.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
-    Dim desarrollo As Boolean = False
     LayoutControlItem3.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
   End Sub
   Sub ayuda()

@@ -44,12 +44,10 @@ Public Class frmAdminEvaluacionesPuntosInteres
     End Sub
 
     Private Sub btnQuitarEvaluacion_Click(sender As Object, e As EventArgs) Handles btnQuitarEvaluacion.Click
-        Dim idEvaluacion As Integer
         Dim idRelacion As Integer
         Dim controller As controllerAdminEvaluacionesPuntosInteres
 
-        ' With no focused row both reads return Nothing, and CInt turns Nothing into 0.
-        idEvaluacion = CInt(Me.GridView1.GetFocusedRowCellValue("id_evaluacion"))
+        ' With no focused row the read returns Nothing, and CInt turns Nothing into 0.
         idRelacion = CInt(Me.GridView1.GetFocusedRowCellValue("Id"))
         controller = New controllerAdminEvaluacionesPuntosInteres(Me)
         controller.quitarEvaluacion(idRelacion)

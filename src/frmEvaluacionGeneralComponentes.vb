@@ -21,9 +21,6 @@ Public Class frmEvaluacionGeneralComponentes
 
         ' Hides the test-data button.
         LayoutControlItem14.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
-        Dim desarrollo As Boolean = False
-
-        LayoutControlItem14.Visibility = DevExpress.XtraLayout.Utils.LayoutVisibility.Never
 
         ' With the text editor disabled, only list items can be picked: "SI"/"NO" and
         ' "NO"/"Bajo"/"Medio"/"Alto".
