@@ -59,8 +59,8 @@ Public Class controllerFrmHome
     Public Sub iniciaFormulario()
 
         With frm
-            .Text = "ZALVINOR - COSO III - SL"
-            .barAcerca.Caption = .barAcerca.Caption & " ZALVINOR - COSO III - SL"
+            .Text = GLOBALES.NOMBRE_PROGRAMA
+            .barAcerca.Caption = .barAcerca.Caption & " " & GLOBALES.NOMBRE_PROGRAMA
         End With
 
     End Sub

@@ -1,6 +1,3 @@
-Imports Control_Interno_Coso_III.ClaseComun
-
-
 Public Class frmEvaluacionGeneralComponentes
     Public controller As New controllerEvaluacionComponente
     Dim tipoComponente As Integer
