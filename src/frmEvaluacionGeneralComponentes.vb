@@ -9,7 +9,7 @@ Public Class frmEvaluacionGeneralComponentes
         InitializeComponent()
         tipoComponente = tipo
     End Sub
-    Private Sub frmComponente1Entorno_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmEvaluacionGeneralComponentes_Load(sender As Object, e As EventArgs) Handles Me.Load
         controller.frm = Me
         controller.iniciaFormulario(tipoComponente)
         controller.grillaDeficiencias()
@@ -24,7 +24,7 @@ Public Class frmEvaluacionGeneralComponentes
         cbFuncion.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
         cbPresente.Properties.TextEditStyle = DevExpress.XtraEditors.Controls.TextEditStyles.DisableTextEditor
     End Sub
-    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles btnCancelar.Click
+    Private Sub btnCancelar_Click(sender As Object, e As EventArgs) Handles btnCancelar.Click
         Me.Close()
     End Sub
 
@@ -41,25 +41,25 @@ Public Class frmEvaluacionGeneralComponentes
         controller.guardarEdicion()
     End Sub
 
-    Private Sub radioPresente_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbPresente.SelectedIndexChanged
+    Private Sub cbPresente_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbPresente.SelectedIndexChanged
         controller.frm = Me
         controller.PresentFuncionamiento()
         controller.calcularEvaluacion()
         controller.verificarCriterioUsuario()
     End Sub
 
-    Private Sub RadioFuncion_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbFuncion.SelectedIndexChanged
+    Private Sub cbFuncion_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbFuncion.SelectedIndexChanged
         controller.frm = Me
         controller.PresentFuncionamiento()
         controller.calcularEvaluacion()
         controller.verificarCriterioUsuario()
     End Sub
 
-    Private Sub GridControl1_DoubleClick(sender As Object, e As EventArgs) Handles GridPrincipios.DoubleClick
+    Private Sub GridPrincipios_DoubleClick(sender As Object, e As EventArgs) Handles GridPrincipios.DoubleClick
         controller.DetalleComponente1()
     End Sub
 
-    Private Sub GridControl2_DoubleClick(sender As Object, e As EventArgs) Handles GridDeficiencias.DoubleClick
+    Private Sub GridDeficiencias_DoubleClick(sender As Object, e As EventArgs) Handles GridDeficiencias.DoubleClick
         controller.DetalleComponente2()
     End Sub
 

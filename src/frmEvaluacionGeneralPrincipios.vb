@@ -32,12 +32,12 @@ Public Class frmEvaluacionGeneralPrincipios
     ''' Runs on every activation, including when a dialog opened from here closes, so the grids and
     ''' maturity messages are rebuilt each time the form regains focus.
     ''' </summary>
-    Private Sub frmPrincipiosParametrizado_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+    Private Sub frmEvaluacionGeneralPrincipios_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         controller.frm = Me
         controller.actualizarGrillas()
         controller.verificarCriterioUsuario()
     End Sub
-    Private Sub frmPrincipiosParametrizado_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmEvaluacionGeneralPrincipios_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         controller.frm = Me
         controller.configurarForm(idComponente)
         ' With typing disabled, the combo values can only be the designer's fixed items.
@@ -58,19 +58,18 @@ Public Class frmEvaluacionGeneralPrincipios
     Private Sub btnGuardar_Click(sender As Object, e As EventArgs) Handles btnGuardar.Click
         controller.GuardarEvaluacion()
     End Sub
-    Private Sub grillaPuntoInteres_DoubleClick(sender As Object, e As EventArgs) Handles grillaPuntosInteres.DoubleClick
+    Private Sub grillaPuntosInteres_DoubleClick(sender As Object, e As EventArgs) Handles grillaPuntosInteres.DoubleClick
         controller.verEvaluacionPrincipio()
     End Sub
     ''' <summary>
-    ''' Despite the name, this handles EditValueChanged. The same three steps run in the same order
-    ''' for either combo.
+    ''' The same three steps run in the same order for either combo.
     ''' </summary>
-    Private Sub cmbPresente_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbPresente.EditValueChanged
+    Private Sub cmbPresente_EditValueChanged(sender As Object, e As EventArgs) Handles cmbPresente.EditValueChanged
         controller.InteraccionPresenteFuncionando()
         controller.calcularEvaluacion()
         controller.verificarCriterioUsuario()
     End Sub
-    Private Sub cmbFuncionamiento_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbFuncionamiento.EditValueChanged
+    Private Sub cmbFuncionamiento_EditValueChanged(sender As Object, e As EventArgs) Handles cmbFuncionamiento.EditValueChanged
         controller.InteraccionPresenteFuncionando()
         controller.calcularEvaluacion()
         controller.verificarCriterioUsuario()

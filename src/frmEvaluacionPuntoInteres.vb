@@ -3,7 +3,7 @@ Public Class frmEvaluacionPuntoInteres
     Private controller As ControllerEvaluacionPuntoInteres
     Private idEvaluacionPuntoInteresActual As Integer
 
-    Private Sub frmFormularioPrincipio_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub frmEvaluacionPuntoInteres_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Me.Close()
     End Sub
 
@@ -12,7 +12,7 @@ Public Class frmEvaluacionPuntoInteres
         idEvaluacionPuntoInteresActual = idPuntoInteres
     End Sub
 
-    Private Sub frmFormularioPrincipio_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmEvaluacionPuntoInteres_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' The controller is created and linked before data loads, so value-change handlers raised
         ' during loading find it set.
         controller = New ControllerEvaluacionPuntoInteres
@@ -35,12 +35,12 @@ Public Class frmEvaluacionPuntoInteres
     ''' Fires on any value change, including values set from code. InteraccionPresenteFuncionando
     ''' runs before calcularEvaluacion, so the level is computed from the values it leaves.
     ''' </summary>
-    Private Sub cmbPresente_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbPresente.EditValueChanged
+    Private Sub cmbPresente_EditValueChanged(sender As Object, e As EventArgs) Handles cmbPresente.EditValueChanged
         Call controller.InteraccionPresenteFuncionando()
         Call controller.calcularEvaluacion()
     End Sub
 
-    Private Sub cmbFuncionamiento_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbFuncionamiento.EditValueChanged
+    Private Sub cmbFuncionamiento_EditValueChanged(sender As Object, e As EventArgs) Handles cmbFuncionamiento.EditValueChanged
         Call controller.InteraccionPresenteFuncionando()
         Call controller.calcularEvaluacion()
     End Sub

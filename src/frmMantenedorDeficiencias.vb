@@ -1,6 +1,6 @@
 Public Class frmMantenedorDeficiencias
     Dim controller As New controllerAgregarPuntoInteres
-    Private Sub frmMantenedor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmMantenedorDeficiencias_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Assigned before any other controller call made here.
         controller.frm = Me
         controller.ComboComponente()
@@ -40,7 +40,7 @@ Public Class frmMantenedorDeficiencias
         Me.Close()
     End Sub
 
-    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles btnEliminar.Click
+    Private Sub btnEliminar_Click(sender As Object, e As EventArgs) Handles btnEliminar.Click
         controller.EliminarPuntoInteres()
     End Sub
 
