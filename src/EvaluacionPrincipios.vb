@@ -531,38 +531,38 @@ Public Class EvaluacionPrincipios
     Private Sub mapeoListaPrincipios(ByVal ds As DataSet)
         listaCompletaPrincipios = New List(Of EvaluacionPrincipios)
 
-        Dim epi As EvaluacionPrincipios
+        Dim evp As EvaluacionPrincipios
         If (ds.Tables(0).Rows.Count > 0) Then
             For Each row In ds.Tables(0).Rows
-                epi = New EvaluacionPrincipios()
+                evp = New EvaluacionPrincipios()
                 ' A NULL column leaves the property at its default: 0 for the ids and Nothing for
                 ' the texts.
                 If Not row("idComponente") Is DBNull.Value Then
-                    epi.idcomponente = row("idComponente")
+                    evp.idcomponente = row("idComponente")
                 End If
                 If Not row("idPrincipio") Is DBNull.Value Then
-                    epi.idprincipio = row("idPrincipio")
+                    evp.idprincipio = row("idPrincipio")
                 End If
                 If Not row("explicacion") Is DBNull.Value Then
-                    epi.Explicacion = row("explicacion")
+                    evp.Explicacion = row("explicacion")
                 End If
                 If Not row("presente") Is DBNull.Value Then
-                    epi.Presente = row("presente")
+                    evp.Presente = row("presente")
                 End If
                 If Not row("explicacionPresente") Is DBNull.Value Then
-                    epi.PresenteExplicacion = row("explicacionPresente")
+                    evp.PresenteExplicacion = row("explicacionPresente")
                 End If
                 If Not row("funciona") Is DBNull.Value Then
-                    epi.funcionamiento = row("funciona")
+                    evp.funcionamiento = row("funciona")
                 End If
                 If Not row("explicacionFuncionamiento") Is DBNull.Value Then
-                    epi.FuncionamientoExplicacion = row("explicacionFuncionamiento")
+                    evp.FuncionamientoExplicacion = row("explicacionFuncionamiento")
                 End If
                 If Not row("nivelMadurez") Is DBNull.Value Then
-                    epi.nivelMadurezPrincipio = row("nivelMadurez")
+                    evp.nivelMadurezPrincipio = row("nivelMadurez")
                 End If
 
-                listaCompletaPrincipios.Add(epi)
+                listaCompletaPrincipios.Add(evp)
             Next
         End If
 
