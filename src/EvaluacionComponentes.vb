@@ -375,9 +375,8 @@ Public Class EvaluacionComponentes
     End Sub
 
     ''' <summary>
-    ''' numeroNivel is written as a quoted literal like the text
-    ''' columns. Failures are reported only through the message box, and the method returns normally
-    ''' either way.
+    ''' numeroNivel is written as a quoted literal like the text columns. Failures are reported only
+    ''' through the message box, and the method returns normally either way.
     ''' </summary>
     Public Sub insertaEvaluarComponente()
         Try
